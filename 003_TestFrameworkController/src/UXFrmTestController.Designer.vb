@@ -1,0 +1,75 @@
+Namespace TestFrameworkController
+Partial Class UXFrmTestController
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TPWorkflow As System.Windows.Forms.TabPage
+    Friend WithEvents TPTestResults As System.Windows.Forms.TabPage
+    Friend WithEvents ucTCWorkflow As System.Windows.Forms.TabControl
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnAdd As System.Windows.Forms.Button
+    Friend WithEvents btnClear_All As System.Windows.Forms.Button
+    Friend WithEvents lblNew_Client As System.Windows.Forms.Label
+    Friend WithEvents TextBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents btnRemove_From As System.Windows.Forms.Button
+    Friend WithEvents UXBtnAdd As System.Windows.Forms.Button
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents ListBox5 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox6 As System.Windows.Forms.ListBox
+    Friend WithEvents lblSelected_Team As System.Windows.Forms.Label
+    Friend WithEvents lblUnselected_Team As System.Windows.Forms.Label
+    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents lblDescription As System.Windows.Forms.Label
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ActionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyUsersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ForSelectedRoleToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ForToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyWorkflowToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ForToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ForSelectedRoleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TPAgentConfig As System.Windows.Forms.TabPage
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents btnUpdateAgents As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ListBox3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox4 As System.Windows.Forms.ListBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Workflows As System.Windows.Forms.GroupBox
+    Friend WithEvents btnDeleteWorkflow As System.Windows.Forms.Button
+    Friend WithEvents btnAddWorkflow As System.Windows.Forms.Button
+    Friend WithEvents lbWorkflows As System.Windows.Forms.ListBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtWorkflowName As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents lbWorkflowCommands As System.Windows.Forms.ListBox
+    Friend WithEvents btnUp As System.Windows.Forms.Button
+    Friend WithEvents btnDown As System.Windows.Forms.Button
+    Friend WithEvents TPTest As System.Windows.Forms.TabPage
+    Friend WithEvents btnDeleteCmd As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents TPTestAssemblies As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnBrowseAssembly As System.Windows.Forms.Button
+    Friend WithEvents txtAssemblyName As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents btnAddAssembly As System.Windows.Forms.Button
+End Class
+End Namespace
