@@ -1,0 +1,2 @@
+-- EPM Test Framework Results: the database of the load-test console (009).
+-- The SQL Server stand-in (stubs/SqlServer) builds it from this script.
