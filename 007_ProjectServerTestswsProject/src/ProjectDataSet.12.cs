@@ -155,8 +155,6 @@ namespace ProjectServerTests.wsProject {
         [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")]
         public partial class TaskRow : global::System.Data.DataRow {
             
-            private TaskDataTable tableTask;
-            
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             internal TaskRow(global::System.Data.DataRowBuilder rb) : 
                     base(rb) {

@@ -28,32 +28,32 @@ namespace ProjectServerTests.wsProject {
             [System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override void OnRowChanged(DataRowChangeEventArgs e) {
                 base.OnRowChanged(e);
-                if ((this.aj != null)) {
-                    this.aj(this, new ProjectResourceRowChangeEvent(((ProjectResourceRow)(e.Row)), e.Action));
+                if ((this.ProjectResourceRowChanged != null)) {
+                    this.ProjectResourceRowChanged(this, new ProjectResourceRowChangeEvent(((ProjectResourceRow)(e.Row)), e.Action));
                 }
             }
             
             [System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override void OnRowChanging(DataRowChangeEventArgs e) {
                 base.OnRowChanging(e);
-                if ((this.ai != null)) {
-                    this.ai(this, new ProjectResourceRowChangeEvent(((ProjectResourceRow)(e.Row)), e.Action));
+                if ((this.ProjectResourceRowChanging != null)) {
+                    this.ProjectResourceRowChanging(this, new ProjectResourceRowChangeEvent(((ProjectResourceRow)(e.Row)), e.Action));
                 }
             }
             
             [System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override void OnRowDeleted(DataRowChangeEventArgs e) {
                 base.OnRowDeleted(e);
-                if ((this.al != null)) {
-                    this.al(this, new ProjectResourceRowChangeEvent(((ProjectResourceRow)(e.Row)), e.Action));
+                if ((this.ProjectResourceRowDeleted != null)) {
+                    this.ProjectResourceRowDeleted(this, new ProjectResourceRowChangeEvent(((ProjectResourceRow)(e.Row)), e.Action));
                 }
             }
             
             [System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override void OnRowDeleting(DataRowChangeEventArgs e) {
                 base.OnRowDeleting(e);
-                if ((this.ak != null)) {
-                    this.ak(this, new ProjectResourceRowChangeEvent(((ProjectResourceRow)(e.Row)), e.Action));
+                if ((this.ProjectResourceRowDeleting != null)) {
+                    this.ProjectResourceRowDeleting(this, new ProjectResourceRowChangeEvent(((ProjectResourceRow)(e.Row)), e.Action));
                 }
             }
             

@@ -317,8 +317,8 @@ namespace ProjectServerTests.wsProject {
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override void OnRowChanged(global::System.Data.DataRowChangeEventArgs e) {
                 base.OnRowChanged(e);
-                if ((this.ProjectRowChanged != null)) {
-                    this.ProjectRowChanged(this, new ProjectRowChangeEvent(((ProjectRow)(e.Row)), e.Action));
+                if ((this.ab != null)) {
+                    this.ab(this, new ProjectRowChangeEvent(((ProjectRow)(e.Row)), e.Action));
                 }
             }
 
@@ -329,8 +329,8 @@ namespace ProjectServerTests.wsProject {
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override void OnRowChanging(global::System.Data.DataRowChangeEventArgs e) {
                 base.OnRowChanging(e);
-                if ((this.ProjectRowChanging != null)) {
-                    this.ProjectRowChanging(this, new ProjectRowChangeEvent(((ProjectRow)(e.Row)), e.Action));
+                if ((this.aa != null)) {
+                    this.aa(this, new ProjectRowChangeEvent(((ProjectRow)(e.Row)), e.Action));
                 }
             }
 
@@ -342,8 +342,8 @@ namespace ProjectServerTests.wsProject {
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override void OnRowDeleted(global::System.Data.DataRowChangeEventArgs e) {
                 base.OnRowDeleted(e);
-                if ((this.ProjectRowDeleted != null)) {
-                    this.ProjectRowDeleted(this, new ProjectRowChangeEvent(((ProjectRow)(e.Row)), e.Action));
+                if ((this.ad != null)) {
+                    this.ad(this, new ProjectRowChangeEvent(((ProjectRow)(e.Row)), e.Action));
                 }
             }
 
@@ -354,8 +354,8 @@ namespace ProjectServerTests.wsProject {
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override void OnRowDeleting(global::System.Data.DataRowChangeEventArgs e) {
                 base.OnRowDeleting(e);
-                if ((this.ProjectRowDeleting != null)) {
-                    this.ProjectRowDeleting(this, new ProjectRowChangeEvent(((ProjectRow)(e.Row)), e.Action));
+                if ((this.ac != null)) {
+                    this.ac(this, new ProjectRowChangeEvent(((ProjectRow)(e.Row)), e.Action));
                 }
             }
 
