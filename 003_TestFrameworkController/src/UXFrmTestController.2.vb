@@ -9,9 +9,38 @@ Partial Public Class UXFrmTestController
     Inherits System.Windows.Forms.Form
 
 #Region "Workflows tab"
+    Private Sub btnAddAssembly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddAssembly.Click
+        Try
+            If DuplicateAssembly(Me.txtAssemblyName.Text) Then
+                MessageBox.Show(Me.txtAssemblyName.Text & " is already in the list of test assemblies.", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+            ' The assembly is recorded only when it loads with at least one test class.
+            If AddAssembly(Me.tvAssemblies, Me.txtAssemblyName.Text) Then
+                Dim row As DataRow = Me.ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_ASSEMBLY.Rows.Add()
+                row("Name") = Me.txtAssemblyName.Text
+                row("FullName") = Me.tvAssemblies.Nodes(Me.tvAssemblies.Nodes.Count - 1).Tag
+                Me.txtAssemblyName.Text = ""
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub btnBrowseAssembly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseAssembly.Click
+        ' Only the file name is kept, because AddAssembly loads test assemblies from the
+        ' application folder.
+        If Me.OpenFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Me.txtAssemblyName.Text = Path.GetFileName(Me.OpenFileDialog1.FileName)
+        End If
+    End Sub
+
     Private Sub btnDeleteAssembly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteAssembly.Click
         Try
-            For Each row As DataRow In Me.ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_ASSEMBLY
+            ' Walking backwards, because Delete on a row added since the last save removes it
+            ' from Rows.
+            For i As Integer = Me.ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_ASSEMBLY.Rows.Count - 1 To 0 Step -1
+                Dim row As DataRow = Me.ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_ASSEMBLY.Rows(i)
                 ' Reading a field of a Deleted row throws, so such rows are skipped here and in
                 ' the other table loops.
                 If row.RowState <> DataRowState.Deleted Then
@@ -169,13 +198,13 @@ Partial Public Class UXFrmTestController
         End Try
     End Sub
 
-    Private Sub btnEditWorkflow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEditWorkflow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveWorkflow.Click
         Dim workflowRow As DataRow = Nothing
         Dim cmdRow As DataRow = Nothing
 
         Dim workflowFound As Boolean = False
         For Each workflowRow In Me.ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_WORKFLOW.Rows
-            If workflowRow("Name") = Me.txtWorkflowName.Text Then
+            If workflowRow.RowState <> DataRowState.Deleted AndAlso workflowRow("Name") = Me.txtWorkflowName.Text Then
                 workflowFound = True
                 Exit For
             End If
@@ -278,16 +307,21 @@ Partial Public Class UXFrmTestController
 
 #End Region
 
-    Private Sub btnUnselectAllUsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnUnselectAllUsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUnselectAllUsers.Click
         For Each row As DataGridViewRow In Me.dgSessions.Rows
             row.Selected = False
         Next
     End Sub
 
-    Private Sub btnSelectAllUsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSelectAllUsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectAllUsers.Click
         For Each row As DataGridViewRow In Me.dgSessions.Rows
             row.Selected = True
         Next
+    End Sub
+
+    Private Sub btnUpdateAgents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateAgents.Click
+        ' Reloads the agent sessions that started since the last fill into both agent grids.
+        MSP_EXT_NEW_AGENTTableAdapter.Fill(ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_AGENT)
     End Sub
 
 #Region "Schedule tab"
@@ -360,12 +394,13 @@ Partial Public Class UXFrmTestController
                 tn.Tag = constructor.Name   ' the name of the selected command in the selected assembly
                 ' find the node for the selected parameter
                 For Each param As System.Reflection.ParameterInfo In constructor.GetParameters
-                    tnParam = tn.Nodes.Add(param.Name & "=")
                     Dim pi As CmdParamInfo = New CmdParamInfo()
                     pi.pi = param
-                    ' attribs is never set for constructor parameters, so the default is always ""
-                    ' and GetRequired reports every constructor parameter as required.
+                    ' As for commands, defaults and Required come from the constructor's
+                    ' WWCOETFParameter attributes, matched by parameter name.
+                    pi.attribs = constructor.GetCustomAttributes(False)
                     pi.value = GetDefaultValue(pi.attribs, param.Name)
+                    tnParam = tn.Nodes.Add(param.Name & "=" & pi.value)
                     tnParam.Tag = pi
                 Next
             Next
@@ -393,7 +428,7 @@ Partial Public Class UXFrmTestController
         GetNodeParams(Me.tvCommands)
     End Sub
 
-    Private Sub tvConstructors_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub tvConstructors_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvConstructors.AfterSelect
         GetNodeParams(Me.tvConstructors)
     End Sub
 

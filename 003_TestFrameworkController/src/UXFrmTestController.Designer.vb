@@ -2,6 +2,868 @@ Namespace TestFrameworkController
 Partial Class UXFrmTestController
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.FileToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.menuSaveChanges = New System.Windows.Forms.ToolStripMenuItem()
+        Me.menuRejectChanges = New System.Windows.Forms.ToolStripMenuItem()
+        Me.menuSettings = New System.Windows.Forms.ToolStripMenuItem()
+        Me.menuClearTestResults = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.menuExit = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TPTestAssemblies = New System.Windows.Forms.TabPage()
+        Me.txtAssemblyName = New System.Windows.Forms.TextBox()
+        Me.btnBrowseAssembly = New System.Windows.Forms.Button()
+        Me.btnAddAssembly = New System.Windows.Forms.Button()
+        Me.tvAssemblies = New System.Windows.Forms.TreeView()
+        Me.btnDeleteAssembly = New System.Windows.Forms.Button()
+        Me.TPWorkflow = New System.Windows.Forms.TabPage()
+        Me.tvAvailableCommands = New System.Windows.Forms.TreeView()
+        Me.btnAddCmd = New System.Windows.Forms.Button()
+        Me.lbWorkflowCommands = New System.Windows.Forms.ListBox()
+        Me.btnUp = New System.Windows.Forms.Button()
+        Me.btnDown = New System.Windows.Forms.Button()
+        Me.btnDeleteCmd = New System.Windows.Forms.Button()
+        Me.txtWorkflowName = New System.Windows.Forms.TextBox()
+        Me.btnAddWorkflow = New System.Windows.Forms.Button()
+        Me.lbWorkflows = New System.Windows.Forms.ListBox()
+        Me.btnDeleteWorkflow = New System.Windows.Forms.Button()
+        Me.btnSaveWorkflow = New System.Windows.Forms.Button()
+        Me.TPTest = New System.Windows.Forms.TabPage()
+        Me.cbWorkflow = New System.Windows.Forms.ComboBox()
+        Me.txtAssembly = New System.Windows.Forms.TextBox()
+        Me.txtClass = New System.Windows.Forms.TextBox()
+        Me.tvCommands = New System.Windows.Forms.TreeView()
+        Me.tvConstructors = New System.Windows.Forms.TreeView()
+        Me.txtTestName = New System.Windows.Forms.TextBox()
+        Me.txtDescription = New System.Windows.Forms.TextBox()
+        Me.chkExecuteOnce = New System.Windows.Forms.CheckBox()
+        Me.txtDuration = New System.Windows.Forms.TextBox()
+        Me.chkExecuteImmediate = New System.Windows.Forms.CheckBox()
+        Me.dtpStart = New System.Windows.Forms.DateTimePicker()
+        Me.dgSessions = New System.Windows.Forms.DataGridView()
+        Me.UserNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MachineDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.StartupTimeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SessionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MSP_EXT_NEW_AGENTBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ALTATO_Test_FrameworkDataSet = New TestFrameworkController.ALTATO_Test_FrameworkDataSet()
+        Me.btnSelectAllUsers = New System.Windows.Forms.Button()
+        Me.btnUnselectAllUsers = New System.Windows.Forms.Button()
+        Me.btnSubmitTest = New System.Windows.Forms.Button()
+        Me.TPTestResults = New System.Windows.Forms.TabPage()
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn2 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MSP_EXT_NEW_GetAllTestsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MSP_EXT_NEW_GetAllAgentTestsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TPAgentConfig = New System.Windows.Forms.TabPage()
+        Me.txtConnStr = New System.Windows.Forms.TextBox()
+        Me.dgUsers = New System.Windows.Forms.DataGridView()
+        Me.UserNameDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MachineDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.StartupTimeDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SessionDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MSP_EXT_NEW_AGENTBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.btnUpdateAgents = New System.Windows.Forms.Button()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.MSP_EXT_NEW_ASSEMBLYTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_ASSEMBLYTableAdapter()
+        Me.MSP_EXT_NEW_WORKFLOWTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_WORKFLOWTableAdapter()
+        Me.MSP_EXT_NEW_WORKFLOWCOMMANDTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_WORKFLOWCOMMANDTableAdapter()
+        Me.MSP_EXT_NEW_TESTTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_TESTTableAdapter()
+        Me.MSP_EXT_NEW_COMMANDTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_COMMANDTableAdapter()
+        Me.MSP_EXT_NEW_PARAMTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_PARAMTableAdapter()
+        Me.MSP_EXT_NEW_INITIALIZATION_PARAMTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_INITIALIZATION_PARAMTableAdapter()
+        Me.MSP_EXT_NEW_AGENTTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_AGENTTableAdapter()
+        Me.MSP_EXT_NEW_AGENTTESTTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_AGENTTESTTableAdapter()
+        Me.MSP_EXT_NEW_GetAllTestsTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_GetAllTestsTableAdapter()
+        Me.MSP_EXT_NEW_GetAllAgentTestsTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_GetAllAgentTestsTableAdapter()
+        Me.MSP_EXT_NEW_GetAllCommandResultsTableAdapter = New TestFrameworkController.ALTATO_Test_FrameworkDataSetTableAdapters.MSP_EXT_NEW_GetAllCommandResultsTableAdapter()
+        Me.MenuStrip1.SuspendLayout()
+        Me.StatusStrip1.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.TPTestAssemblies.SuspendLayout()
+        Me.TPWorkflow.SuspendLayout()
+        Me.TPTest.SuspendLayout()
+        CType(Me.dgSessions, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MSP_EXT_NEW_AGENTBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ALTATO_Test_FrameworkDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TPTestResults.SuspendLayout()
+        CType(Me.MSP_EXT_NEW_GetAllTestsDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MSP_EXT_NEW_GetAllTestsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MSP_EXT_NEW_GetAllAgentTestsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TPAgentConfig.SuspendLayout()
+        CType(Me.dgUsers, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MSP_EXT_NEW_AGENTBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem1})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(800, 24)
+        Me.MenuStrip1.TabIndex = 0
+        '
+        'FileToolStripMenuItem1
+        '
+        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menuSaveChanges, Me.menuRejectChanges, Me.menuSettings, Me.menuClearTestResults, Me.ToolStripSeparator1, Me.menuExit})
+        Me.FileToolStripMenuItem1.Name = "FileToolStripMenuItem1"
+        Me.FileToolStripMenuItem1.Size = New System.Drawing.Size(37, 20)
+        Me.FileToolStripMenuItem1.Text = "&File"
+        '
+        'menuSaveChanges
+        '
+        Me.menuSaveChanges.Name = "menuSaveChanges"
+        Me.menuSaveChanges.Size = New System.Drawing.Size(180, 22)
+        Me.menuSaveChanges.Text = "&Save Changes"
+        '
+        'menuRejectChanges
+        '
+        Me.menuRejectChanges.Name = "menuRejectChanges"
+        Me.menuRejectChanges.Size = New System.Drawing.Size(180, 22)
+        Me.menuRejectChanges.Text = "&Reject Changes"
+        '
+        'menuSettings
+        '
+        Me.menuSettings.Name = "menuSettings"
+        Me.menuSettings.Size = New System.Drawing.Size(180, 22)
+        Me.menuSettings.Text = "Se&ttings"
+        '
+        'menuClearTestResults
+        '
+        Me.menuClearTestResults.Name = "menuClearTestResults"
+        Me.menuClearTestResults.Size = New System.Drawing.Size(180, 22)
+        Me.menuClearTestResults.Text = "&Clear Test Results"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(177, 6)
+        '
+        'menuExit
+        '
+        Me.menuExit.Name = "menuExit"
+        Me.menuExit.Size = New System.Drawing.Size(180, 22)
+        Me.menuExit.Text = "E&xit"
+        '
+        'StatusStrip1
+        '
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1})
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 578)
+        Me.StatusStrip1.Name = "StatusStrip1"
+        Me.StatusStrip1.Size = New System.Drawing.Size(800, 22)
+        Me.StatusStrip1.TabIndex = 2
+        '
+        'ToolStripStatusLabel1
+        '
+        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
+        Me.ToolStripStatusLabel1.Size = New System.Drawing.Size(0, 17)
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Controls.Add(Me.TPTestAssemblies)
+        Me.TabControl1.Controls.Add(Me.TPWorkflow)
+        Me.TabControl1.Controls.Add(Me.TPTest)
+        Me.TabControl1.Controls.Add(Me.TPTestResults)
+        Me.TabControl1.Controls.Add(Me.TPAgentConfig)
+        Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabControl1.Enabled = False
+        Me.TabControl1.Location = New System.Drawing.Point(0, 24)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(800, 554)
+        Me.TabControl1.TabIndex = 1
+        '
+        'TPTestAssemblies
+        '
+        Me.TPTestAssemblies.Controls.Add(Me.txtAssemblyName)
+        Me.TPTestAssemblies.Controls.Add(Me.btnBrowseAssembly)
+        Me.TPTestAssemblies.Controls.Add(Me.btnAddAssembly)
+        Me.TPTestAssemblies.Controls.Add(Me.tvAssemblies)
+        Me.TPTestAssemblies.Controls.Add(Me.btnDeleteAssembly)
+        Me.TPTestAssemblies.Location = New System.Drawing.Point(4, 22)
+        Me.TPTestAssemblies.Name = "TPTestAssemblies"
+        Me.TPTestAssemblies.Padding = New System.Windows.Forms.Padding(3)
+        Me.TPTestAssemblies.Size = New System.Drawing.Size(792, 528)
+        Me.TPTestAssemblies.TabIndex = 0
+        Me.TPTestAssemblies.Text = "Test Assemblies"
+        Me.TPTestAssemblies.UseVisualStyleBackColor = True
+        '
+        'txtAssemblyName
+        '
+        Me.txtAssemblyName.Location = New System.Drawing.Point(12, 12)
+        Me.txtAssemblyName.Name = "txtAssemblyName"
+        Me.txtAssemblyName.Size = New System.Drawing.Size(500, 20)
+        Me.txtAssemblyName.TabIndex = 0
+        '
+        'btnBrowseAssembly
+        '
+        Me.btnBrowseAssembly.Location = New System.Drawing.Point(520, 10)
+        Me.btnBrowseAssembly.Name = "btnBrowseAssembly"
+        Me.btnBrowseAssembly.Size = New System.Drawing.Size(75, 23)
+        Me.btnBrowseAssembly.TabIndex = 1
+        Me.btnBrowseAssembly.Text = "Browse..."
+        Me.btnBrowseAssembly.UseVisualStyleBackColor = True
+        '
+        'btnAddAssembly
+        '
+        Me.btnAddAssembly.Enabled = False
+        Me.btnAddAssembly.Location = New System.Drawing.Point(601, 10)
+        Me.btnAddAssembly.Name = "btnAddAssembly"
+        Me.btnAddAssembly.Size = New System.Drawing.Size(75, 23)
+        Me.btnAddAssembly.TabIndex = 2
+        Me.btnAddAssembly.Text = "Add"
+        Me.btnAddAssembly.UseVisualStyleBackColor = True
+        '
+        'tvAssemblies
+        '
+        Me.tvAssemblies.HideSelection = False
+        Me.tvAssemblies.Location = New System.Drawing.Point(12, 40)
+        Me.tvAssemblies.Name = "tvAssemblies"
+        Me.tvAssemblies.Size = New System.Drawing.Size(583, 470)
+        Me.tvAssemblies.TabIndex = 3
+        '
+        'btnDeleteAssembly
+        '
+        Me.btnDeleteAssembly.Enabled = False
+        Me.btnDeleteAssembly.Location = New System.Drawing.Point(601, 40)
+        Me.btnDeleteAssembly.Name = "btnDeleteAssembly"
+        Me.btnDeleteAssembly.Size = New System.Drawing.Size(75, 23)
+        Me.btnDeleteAssembly.TabIndex = 4
+        Me.btnDeleteAssembly.Text = "Delete"
+        Me.btnDeleteAssembly.UseVisualStyleBackColor = True
+        '
+        'TPWorkflow
+        '
+        Me.TPWorkflow.Controls.Add(Me.tvAvailableCommands)
+        Me.TPWorkflow.Controls.Add(Me.btnAddCmd)
+        Me.TPWorkflow.Controls.Add(Me.lbWorkflowCommands)
+        Me.TPWorkflow.Controls.Add(Me.btnUp)
+        Me.TPWorkflow.Controls.Add(Me.btnDown)
+        Me.TPWorkflow.Controls.Add(Me.btnDeleteCmd)
+        Me.TPWorkflow.Controls.Add(Me.txtWorkflowName)
+        Me.TPWorkflow.Controls.Add(Me.btnAddWorkflow)
+        Me.TPWorkflow.Controls.Add(Me.lbWorkflows)
+        Me.TPWorkflow.Controls.Add(Me.btnDeleteWorkflow)
+        Me.TPWorkflow.Controls.Add(Me.btnSaveWorkflow)
+        Me.TPWorkflow.Location = New System.Drawing.Point(4, 22)
+        Me.TPWorkflow.Name = "TPWorkflow"
+        Me.TPWorkflow.Padding = New System.Windows.Forms.Padding(3)
+        Me.TPWorkflow.Size = New System.Drawing.Size(792, 528)
+        Me.TPWorkflow.TabIndex = 1
+        Me.TPWorkflow.Text = "Workflows"
+        Me.TPWorkflow.UseVisualStyleBackColor = True
+        '
+        'tvAvailableCommands
+        '
+        Me.tvAvailableCommands.HideSelection = False
+        Me.tvAvailableCommands.Location = New System.Drawing.Point(12, 12)
+        Me.tvAvailableCommands.Name = "tvAvailableCommands"
+        Me.tvAvailableCommands.Size = New System.Drawing.Size(300, 498)
+        Me.tvAvailableCommands.TabIndex = 0
+        '
+        'btnAddCmd
+        '
+        Me.btnAddCmd.Enabled = False
+        Me.btnAddCmd.Location = New System.Drawing.Point(320, 12)
+        Me.btnAddCmd.Name = "btnAddCmd"
+        Me.btnAddCmd.Size = New System.Drawing.Size(75, 23)
+        Me.btnAddCmd.TabIndex = 1
+        Me.btnAddCmd.Text = "Add >"
+        Me.btnAddCmd.UseVisualStyleBackColor = True
+        '
+        'lbWorkflowCommands
+        '
+        Me.lbWorkflowCommands.FormattingEnabled = True
+        Me.lbWorkflowCommands.Location = New System.Drawing.Point(403, 12)
+        Me.lbWorkflowCommands.Name = "lbWorkflowCommands"
+        Me.lbWorkflowCommands.Size = New System.Drawing.Size(250, 225)
+        Me.lbWorkflowCommands.TabIndex = 2
+        '
+        'btnUp
+        '
+        Me.btnUp.Enabled = False
+        Me.btnUp.Location = New System.Drawing.Point(661, 12)
+        Me.btnUp.Name = "btnUp"
+        Me.btnUp.Size = New System.Drawing.Size(75, 23)
+        Me.btnUp.TabIndex = 3
+        Me.btnUp.Text = "Up"
+        Me.btnUp.UseVisualStyleBackColor = True
+        '
+        'btnDown
+        '
+        Me.btnDown.Enabled = False
+        Me.btnDown.Location = New System.Drawing.Point(661, 41)
+        Me.btnDown.Name = "btnDown"
+        Me.btnDown.Size = New System.Drawing.Size(75, 23)
+        Me.btnDown.TabIndex = 4
+        Me.btnDown.Text = "Down"
+        Me.btnDown.UseVisualStyleBackColor = True
+        '
+        'btnDeleteCmd
+        '
+        Me.btnDeleteCmd.Enabled = False
+        Me.btnDeleteCmd.Location = New System.Drawing.Point(661, 70)
+        Me.btnDeleteCmd.Name = "btnDeleteCmd"
+        Me.btnDeleteCmd.Size = New System.Drawing.Size(75, 23)
+        Me.btnDeleteCmd.TabIndex = 5
+        Me.btnDeleteCmd.Text = "Delete"
+        Me.btnDeleteCmd.UseVisualStyleBackColor = True
+        '
+        'txtWorkflowName
+        '
+        Me.txtWorkflowName.Location = New System.Drawing.Point(403, 247)
+        Me.txtWorkflowName.Name = "txtWorkflowName"
+        Me.txtWorkflowName.Size = New System.Drawing.Size(250, 20)
+        Me.txtWorkflowName.TabIndex = 6
+        '
+        'btnAddWorkflow
+        '
+        Me.btnAddWorkflow.Enabled = False
+        Me.btnAddWorkflow.Location = New System.Drawing.Point(661, 245)
+        Me.btnAddWorkflow.Name = "btnAddWorkflow"
+        Me.btnAddWorkflow.Size = New System.Drawing.Size(100, 23)
+        Me.btnAddWorkflow.TabIndex = 7
+        Me.btnAddWorkflow.Text = "Add Workflow"
+        Me.btnAddWorkflow.UseVisualStyleBackColor = True
+        '
+        'lbWorkflows
+        '
+        Me.lbWorkflows.FormattingEnabled = True
+        Me.lbWorkflows.Location = New System.Drawing.Point(403, 277)
+        Me.lbWorkflows.Name = "lbWorkflows"
+        Me.lbWorkflows.Size = New System.Drawing.Size(250, 225)
+        Me.lbWorkflows.TabIndex = 8
+        '
+        'btnDeleteWorkflow
+        '
+        Me.btnDeleteWorkflow.Enabled = False
+        Me.btnDeleteWorkflow.Location = New System.Drawing.Point(661, 277)
+        Me.btnDeleteWorkflow.Name = "btnDeleteWorkflow"
+        Me.btnDeleteWorkflow.Size = New System.Drawing.Size(100, 23)
+        Me.btnDeleteWorkflow.TabIndex = 9
+        Me.btnDeleteWorkflow.Text = "Delete Workflow"
+        Me.btnDeleteWorkflow.UseVisualStyleBackColor = True
+        '
+        'btnSaveWorkflow
+        '
+        Me.btnSaveWorkflow.Enabled = False
+        Me.btnSaveWorkflow.Location = New System.Drawing.Point(661, 306)
+        Me.btnSaveWorkflow.Name = "btnSaveWorkflow"
+        Me.btnSaveWorkflow.Size = New System.Drawing.Size(100, 23)
+        Me.btnSaveWorkflow.TabIndex = 10
+        Me.btnSaveWorkflow.Text = "Save Workflow"
+        Me.btnSaveWorkflow.UseVisualStyleBackColor = True
+        '
+        'TPTest
+        '
+        Me.TPTest.Controls.Add(Me.cbWorkflow)
+        Me.TPTest.Controls.Add(Me.txtAssembly)
+        Me.TPTest.Controls.Add(Me.txtClass)
+        Me.TPTest.Controls.Add(Me.tvCommands)
+        Me.TPTest.Controls.Add(Me.tvConstructors)
+        Me.TPTest.Controls.Add(Me.txtTestName)
+        Me.TPTest.Controls.Add(Me.txtDescription)
+        Me.TPTest.Controls.Add(Me.chkExecuteOnce)
+        Me.TPTest.Controls.Add(Me.txtDuration)
+        Me.TPTest.Controls.Add(Me.chkExecuteImmediate)
+        Me.TPTest.Controls.Add(Me.dtpStart)
+        Me.TPTest.Controls.Add(Me.dgSessions)
+        Me.TPTest.Controls.Add(Me.btnSelectAllUsers)
+        Me.TPTest.Controls.Add(Me.btnUnselectAllUsers)
+        Me.TPTest.Controls.Add(Me.btnSubmitTest)
+        Me.TPTest.Location = New System.Drawing.Point(4, 22)
+        Me.TPTest.Name = "TPTest"
+        Me.TPTest.Padding = New System.Windows.Forms.Padding(3)
+        Me.TPTest.Size = New System.Drawing.Size(792, 528)
+        Me.TPTest.TabIndex = 2
+        Me.TPTest.Text = "Test"
+        Me.TPTest.UseVisualStyleBackColor = True
+        '
+        'cbWorkflow
+        '
+        Me.cbWorkflow.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbWorkflow.FormattingEnabled = True
+        Me.cbWorkflow.Location = New System.Drawing.Point(12, 12)
+        Me.cbWorkflow.Name = "cbWorkflow"
+        Me.cbWorkflow.Size = New System.Drawing.Size(250, 21)
+        Me.cbWorkflow.TabIndex = 0
+        '
+        'txtAssembly
+        '
+        Me.txtAssembly.Location = New System.Drawing.Point(270, 12)
+        Me.txtAssembly.Name = "txtAssembly"
+        Me.txtAssembly.ReadOnly = True
+        Me.txtAssembly.Size = New System.Drawing.Size(250, 20)
+        Me.txtAssembly.TabIndex = 1
+        '
+        'txtClass
+        '
+        Me.txtClass.Location = New System.Drawing.Point(528, 12)
+        Me.txtClass.Name = "txtClass"
+        Me.txtClass.ReadOnly = True
+        Me.txtClass.Size = New System.Drawing.Size(250, 20)
+        Me.txtClass.TabIndex = 2
+        '
+        'tvCommands
+        '
+        Me.tvCommands.Location = New System.Drawing.Point(12, 40)
+        Me.tvCommands.Name = "tvCommands"
+        Me.tvCommands.Size = New System.Drawing.Size(379, 200)
+        Me.tvCommands.TabIndex = 3
+        '
+        'tvConstructors
+        '
+        Me.tvConstructors.Location = New System.Drawing.Point(399, 40)
+        Me.tvConstructors.Name = "tvConstructors"
+        Me.tvConstructors.Size = New System.Drawing.Size(379, 200)
+        Me.tvConstructors.TabIndex = 4
+        '
+        'txtTestName
+        '
+        Me.txtTestName.Location = New System.Drawing.Point(12, 248)
+        Me.txtTestName.Name = "txtTestName"
+        Me.txtTestName.Size = New System.Drawing.Size(379, 20)
+        Me.txtTestName.TabIndex = 5
+        '
+        'txtDescription
+        '
+        Me.txtDescription.Location = New System.Drawing.Point(399, 248)
+        Me.txtDescription.Name = "txtDescription"
+        Me.txtDescription.Size = New System.Drawing.Size(379, 20)
+        Me.txtDescription.TabIndex = 6
+        '
+        'chkExecuteOnce
+        '
+        Me.chkExecuteOnce.AutoSize = True
+        Me.chkExecuteOnce.Checked = True
+        Me.chkExecuteOnce.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chkExecuteOnce.Location = New System.Drawing.Point(12, 278)
+        Me.chkExecuteOnce.Name = "chkExecuteOnce"
+        Me.chkExecuteOnce.Size = New System.Drawing.Size(92, 17)
+        Me.chkExecuteOnce.TabIndex = 7
+        Me.chkExecuteOnce.Text = "Execute Once"
+        Me.chkExecuteOnce.UseVisualStyleBackColor = True
+        '
+        'txtDuration
+        '
+        Me.txtDuration.Enabled = False
+        Me.txtDuration.Location = New System.Drawing.Point(110, 276)
+        Me.txtDuration.Name = "txtDuration"
+        Me.txtDuration.Size = New System.Drawing.Size(80, 20)
+        Me.txtDuration.TabIndex = 8
+        '
+        'chkExecuteImmediate
+        '
+        Me.chkExecuteImmediate.AutoSize = True
+        Me.chkExecuteImmediate.Checked = True
+        Me.chkExecuteImmediate.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chkExecuteImmediate.Location = New System.Drawing.Point(210, 278)
+        Me.chkExecuteImmediate.Name = "chkExecuteImmediate"
+        Me.chkExecuteImmediate.Size = New System.Drawing.Size(121, 17)
+        Me.chkExecuteImmediate.TabIndex = 9
+        Me.chkExecuteImmediate.Text = "Execute Immediately"
+        Me.chkExecuteImmediate.UseVisualStyleBackColor = True
+        '
+        'dtpStart
+        '
+        Me.dtpStart.CustomFormat = "yyyy-MM-dd HH:mm:ss"
+        Me.dtpStart.Enabled = False
+        Me.dtpStart.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpStart.Location = New System.Drawing.Point(340, 276)
+        Me.dtpStart.Name = "dtpStart"
+        Me.dtpStart.Size = New System.Drawing.Size(180, 20)
+        Me.dtpStart.TabIndex = 10
+        '
+        'dgSessions
+        '
+        Me.dgSessions.AllowUserToAddRows = False
+        Me.dgSessions.AllowUserToDeleteRows = False
+        Me.dgSessions.AutoGenerateColumns = False
+        Me.dgSessions.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.UserNameDataGridViewTextBoxColumn, Me.MachineDataGridViewTextBoxColumn, Me.StartupTimeDataGridViewTextBoxColumn, Me.SessionDataGridViewTextBoxColumn})
+        Me.dgSessions.DataSource = Me.MSP_EXT_NEW_AGENTBindingSource
+        Me.dgSessions.Location = New System.Drawing.Point(12, 306)
+        Me.dgSessions.Name = "dgSessions"
+        Me.dgSessions.ReadOnly = True
+        Me.dgSessions.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgSessions.Size = New System.Drawing.Size(660, 204)
+        Me.dgSessions.TabIndex = 11
+        '
+        'UserNameDataGridViewTextBoxColumn
+        '
+        Me.UserNameDataGridViewTextBoxColumn.DataPropertyName = "UserName"
+        Me.UserNameDataGridViewTextBoxColumn.HeaderText = "UserName"
+        Me.UserNameDataGridViewTextBoxColumn.Name = "UserNameDataGridViewTextBoxColumn"
+        Me.UserNameDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'MachineDataGridViewTextBoxColumn
+        '
+        Me.MachineDataGridViewTextBoxColumn.DataPropertyName = "Machine"
+        Me.MachineDataGridViewTextBoxColumn.HeaderText = "Machine"
+        Me.MachineDataGridViewTextBoxColumn.Name = "MachineDataGridViewTextBoxColumn"
+        Me.MachineDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'StartupTimeDataGridViewTextBoxColumn
+        '
+        Me.StartupTimeDataGridViewTextBoxColumn.DataPropertyName = "Startup Time"
+        Me.StartupTimeDataGridViewTextBoxColumn.HeaderText = "Startup Time"
+        Me.StartupTimeDataGridViewTextBoxColumn.Name = "StartupTimeDataGridViewTextBoxColumn"
+        Me.StartupTimeDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'SessionDataGridViewTextBoxColumn
+        '
+        Me.SessionDataGridViewTextBoxColumn.DataPropertyName = "Session"
+        Me.SessionDataGridViewTextBoxColumn.HeaderText = "Session"
+        Me.SessionDataGridViewTextBoxColumn.Name = "SessionDataGridViewTextBoxColumn"
+        Me.SessionDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'MSP_EXT_NEW_AGENTBindingSource
+        '
+        Me.MSP_EXT_NEW_AGENTBindingSource.DataMember = "MSP_EXT_NEW_AGENT"
+        Me.MSP_EXT_NEW_AGENTBindingSource.DataSource = Me.ALTATO_Test_FrameworkDataSet
+        '
+        'ALTATO_Test_FrameworkDataSet
+        '
+        Me.ALTATO_Test_FrameworkDataSet.DataSetName = "ALTATO_Test_FrameworkDataSet"
+        Me.ALTATO_Test_FrameworkDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'btnSelectAllUsers
+        '
+        Me.btnSelectAllUsers.Location = New System.Drawing.Point(680, 306)
+        Me.btnSelectAllUsers.Name = "btnSelectAllUsers"
+        Me.btnSelectAllUsers.Size = New System.Drawing.Size(98, 23)
+        Me.btnSelectAllUsers.TabIndex = 12
+        Me.btnSelectAllUsers.Text = "Select All"
+        Me.btnSelectAllUsers.UseVisualStyleBackColor = True
+        '
+        'btnUnselectAllUsers
+        '
+        Me.btnUnselectAllUsers.Location = New System.Drawing.Point(680, 335)
+        Me.btnUnselectAllUsers.Name = "btnUnselectAllUsers"
+        Me.btnUnselectAllUsers.Size = New System.Drawing.Size(98, 23)
+        Me.btnUnselectAllUsers.TabIndex = 13
+        Me.btnUnselectAllUsers.Text = "Unselect All"
+        Me.btnUnselectAllUsers.UseVisualStyleBackColor = True
+        '
+        'btnSubmitTest
+        '
+        Me.btnSubmitTest.Location = New System.Drawing.Point(680, 487)
+        Me.btnSubmitTest.Name = "btnSubmitTest"
+        Me.btnSubmitTest.Size = New System.Drawing.Size(98, 23)
+        Me.btnSubmitTest.TabIndex = 14
+        Me.btnSubmitTest.Text = "Submit Test"
+        Me.btnSubmitTest.UseVisualStyleBackColor = True
+        '
+        'TPTestResults
+        '
+        Me.TPTestResults.Controls.Add(Me.MSP_EXT_NEW_GetAllTestsDataGridView)
+        Me.TPTestResults.Controls.Add(Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView)
+        Me.TPTestResults.Location = New System.Drawing.Point(4, 22)
+        Me.TPTestResults.Name = "TPTestResults"
+        Me.TPTestResults.Padding = New System.Windows.Forms.Padding(3)
+        Me.TPTestResults.Size = New System.Drawing.Size(792, 528)
+        Me.TPTestResults.TabIndex = 3
+        Me.TPTestResults.Text = "Test Results"
+        Me.TPTestResults.UseVisualStyleBackColor = True
+        '
+        'MSP_EXT_NEW_GetAllTestsDataGridView
+        '
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.AllowUserToAddRows = False
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.AllowUserToDeleteRows = False
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.AutoGenerateColumns = False
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn7, Me.DataGridViewCheckBoxColumn2, Me.DataGridViewTextBoxColumn8, Me.ID})
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.DataSource = Me.MSP_EXT_NEW_GetAllTestsBindingSource
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.Location = New System.Drawing.Point(12, 12)
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.MultiSelect = False
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.Name = "MSP_EXT_NEW_GetAllTestsDataGridView"
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.ReadOnly = True
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.Size = New System.Drawing.Size(766, 270)
+        Me.MSP_EXT_NEW_GetAllTestsDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "Name"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Name"
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "WorkflowName"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "WorkflowName"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "AssemblyName"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "AssemblyName"
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "ClassName"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "ClassName"
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "DateSubmitted"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "DateSubmitted"
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "Duration"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Duration"
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.ReadOnly = True
+        '
+        'DataGridViewCheckBoxColumn1
+        '
+        Me.DataGridViewCheckBoxColumn1.DataPropertyName = "ExecuteOnce"
+        Me.DataGridViewCheckBoxColumn1.HeaderText = "ExecuteOnce"
+        Me.DataGridViewCheckBoxColumn1.Name = "DataGridViewCheckBoxColumn1"
+        Me.DataGridViewCheckBoxColumn1.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "StartTime"
+        Me.DataGridViewTextBoxColumn7.HeaderText = "StartTime"
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        Me.DataGridViewTextBoxColumn7.ReadOnly = True
+        '
+        'DataGridViewCheckBoxColumn2
+        '
+        Me.DataGridViewCheckBoxColumn2.DataPropertyName = "ExecuteImmediately"
+        Me.DataGridViewCheckBoxColumn2.HeaderText = "ExecuteImmediately"
+        Me.DataGridViewCheckBoxColumn2.Name = "DataGridViewCheckBoxColumn2"
+        Me.DataGridViewCheckBoxColumn2.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Description"
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.ReadOnly = True
+        '
+        'ID
+        '
+        Me.ID.DataPropertyName = "ID"
+        Me.ID.HeaderText = "ID"
+        Me.ID.Name = "ID"
+        Me.ID.ReadOnly = True
+        '
+        'MSP_EXT_NEW_GetAllTestsBindingSource
+        '
+        Me.MSP_EXT_NEW_GetAllTestsBindingSource.DataMember = "MSP_EXT_NEW_GetAllTests"
+        Me.MSP_EXT_NEW_GetAllTestsBindingSource.DataSource = Me.ALTATO_Test_FrameworkDataSet
+        '
+        'MSP_EXT_NEW_GetAllAgentTestsDataGridView
+        '
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView.AllowUserToAddRows = False
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView.AllowUserToDeleteRows = False
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView.AutoGenerateColumns = False
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn11})
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView.DataSource = Me.MSP_EXT_NEW_GetAllAgentTestsBindingSource
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView.Location = New System.Drawing.Point(12, 290)
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView.Name = "MSP_EXT_NEW_GetAllAgentTestsDataGridView"
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView.ReadOnly = True
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView.Size = New System.Drawing.Size(766, 220)
+        Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView.TabIndex = 1
+        '
+        'DataGridViewTextBoxColumn9
+        '
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "UserName"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "UserName"
+        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn10
+        '
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "Status"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "Status"
+        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
+        Me.DataGridViewTextBoxColumn10.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn12
+        '
+        Me.DataGridViewTextBoxColumn12.DataPropertyName = "StartTime"
+        Me.DataGridViewTextBoxColumn12.HeaderText = "StartTime"
+        Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
+        Me.DataGridViewTextBoxColumn12.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn13
+        '
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "EndTime"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "EndTime"
+        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn11
+        '
+        Me.DataGridViewTextBoxColumn11.DataPropertyName = "TestID"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "TestID"
+        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
+        Me.DataGridViewTextBoxColumn11.ReadOnly = True
+        '
+        'MSP_EXT_NEW_GetAllAgentTestsBindingSource
+        '
+        Me.MSP_EXT_NEW_GetAllAgentTestsBindingSource.DataMember = "MSP_EXT_NEW_GetAllAgentTests"
+        Me.MSP_EXT_NEW_GetAllAgentTestsBindingSource.DataSource = Me.ALTATO_Test_FrameworkDataSet
+        '
+        'TPAgentConfig
+        '
+        Me.TPAgentConfig.Controls.Add(Me.txtConnStr)
+        Me.TPAgentConfig.Controls.Add(Me.dgUsers)
+        Me.TPAgentConfig.Controls.Add(Me.btnUpdateAgents)
+        Me.TPAgentConfig.Location = New System.Drawing.Point(4, 22)
+        Me.TPAgentConfig.Name = "TPAgentConfig"
+        Me.TPAgentConfig.Padding = New System.Windows.Forms.Padding(3)
+        Me.TPAgentConfig.Size = New System.Drawing.Size(792, 528)
+        Me.TPAgentConfig.TabIndex = 4
+        Me.TPAgentConfig.Text = "Agent Configuration"
+        Me.TPAgentConfig.UseVisualStyleBackColor = True
+        '
+        'txtConnStr
+        '
+        Me.txtConnStr.Location = New System.Drawing.Point(12, 12)
+        Me.txtConnStr.Name = "txtConnStr"
+        Me.txtConnStr.ReadOnly = True
+        Me.txtConnStr.Size = New System.Drawing.Size(660, 20)
+        Me.txtConnStr.TabIndex = 0
+        '
+        'dgUsers
+        '
+        Me.dgUsers.AutoGenerateColumns = False
+        Me.dgUsers.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.UserNameDataGridViewTextBoxColumn1, Me.MachineDataGridViewTextBoxColumn1, Me.StartupTimeDataGridViewTextBoxColumn1, Me.SessionDataGridViewTextBoxColumn1})
+        Me.dgUsers.DataSource = Me.MSP_EXT_NEW_AGENTBindingSource1
+        Me.dgUsers.Location = New System.Drawing.Point(12, 40)
+        Me.dgUsers.Name = "dgUsers"
+        Me.dgUsers.Size = New System.Drawing.Size(660, 470)
+        Me.dgUsers.TabIndex = 1
+        '
+        'UserNameDataGridViewTextBoxColumn1
+        '
+        Me.UserNameDataGridViewTextBoxColumn1.DataPropertyName = "UserName"
+        Me.UserNameDataGridViewTextBoxColumn1.HeaderText = "UserName"
+        Me.UserNameDataGridViewTextBoxColumn1.Name = "UserNameDataGridViewTextBoxColumn1"
+        '
+        'MachineDataGridViewTextBoxColumn1
+        '
+        Me.MachineDataGridViewTextBoxColumn1.DataPropertyName = "Machine"
+        Me.MachineDataGridViewTextBoxColumn1.HeaderText = "Machine"
+        Me.MachineDataGridViewTextBoxColumn1.Name = "MachineDataGridViewTextBoxColumn1"
+        '
+        'StartupTimeDataGridViewTextBoxColumn1
+        '
+        Me.StartupTimeDataGridViewTextBoxColumn1.DataPropertyName = "Startup Time"
+        Me.StartupTimeDataGridViewTextBoxColumn1.HeaderText = "Startup Time"
+        Me.StartupTimeDataGridViewTextBoxColumn1.Name = "StartupTimeDataGridViewTextBoxColumn1"
+        '
+        'SessionDataGridViewTextBoxColumn1
+        '
+        Me.SessionDataGridViewTextBoxColumn1.DataPropertyName = "Session"
+        Me.SessionDataGridViewTextBoxColumn1.HeaderText = "Session"
+        Me.SessionDataGridViewTextBoxColumn1.Name = "SessionDataGridViewTextBoxColumn1"
+        '
+        'MSP_EXT_NEW_AGENTBindingSource1
+        '
+        Me.MSP_EXT_NEW_AGENTBindingSource1.DataMember = "MSP_EXT_NEW_AGENT"
+        Me.MSP_EXT_NEW_AGENTBindingSource1.DataSource = Me.ALTATO_Test_FrameworkDataSet
+        '
+        'btnUpdateAgents
+        '
+        Me.btnUpdateAgents.Location = New System.Drawing.Point(680, 40)
+        Me.btnUpdateAgents.Name = "btnUpdateAgents"
+        Me.btnUpdateAgents.Size = New System.Drawing.Size(98, 23)
+        Me.btnUpdateAgents.TabIndex = 2
+        Me.btnUpdateAgents.Text = "Update Agents"
+        Me.btnUpdateAgents.UseVisualStyleBackColor = True
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.Filter = "Assemblies (*.dll)|*.dll"
+        '
+        'UXFrmTestController
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.StatusStrip1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "UXFrmTestController"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Test Framework Controller"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.StatusStrip1.ResumeLayout(False)
+        Me.StatusStrip1.PerformLayout()
+        Me.TabControl1.ResumeLayout(False)
+        Me.TPTestAssemblies.ResumeLayout(False)
+        Me.TPTestAssemblies.PerformLayout()
+        Me.TPWorkflow.ResumeLayout(False)
+        Me.TPWorkflow.PerformLayout()
+        Me.TPTest.ResumeLayout(False)
+        Me.TPTest.PerformLayout()
+        CType(Me.dgSessions, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MSP_EXT_NEW_AGENTBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ALTATO_Test_FrameworkDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TPTestResults.ResumeLayout(False)
+        CType(Me.MSP_EXT_NEW_GetAllTestsDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MSP_EXT_NEW_GetAllTestsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MSP_EXT_NEW_GetAllAgentTestsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TPAgentConfig.ResumeLayout(False)
+        Me.TPAgentConfig.PerformLayout()
+        CType(Me.dgUsers, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MSP_EXT_NEW_AGENTBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TPWorkflow As System.Windows.Forms.TabPage
     Friend WithEvents TPTestResults As System.Windows.Forms.TabPage

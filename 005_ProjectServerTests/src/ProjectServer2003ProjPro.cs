@@ -4,6 +4,7 @@ using System.Diagnostics;
 namespace ProjectServerTests
 {
     [EPMTF()]    
+    [BriraRa.WWCOETFClass]
     public class ProjectServer2003ProjPro :IDisposable
     {
         public ProjectServer2003ProjPro ()

@@ -2,5 +2,10 @@ Namespace My
 
     Partial Friend Class MyApplication
 
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.TestFrameworkController.UXFrmTestController
+        End Sub
+
     End Class
 End Namespace
