@@ -47,6 +47,7 @@ Partial Class CmdParams
         Me.txtName.Name = "txtName"
         Me.txtName.ReadOnly = True
         Me.txtName.Size = New System.Drawing.Size(250, 20)
+        Me.txtName.TabStop = False
         Me.txtName.TabIndex = 1
         '
         'Label2
@@ -64,6 +65,7 @@ Partial Class CmdParams
         Me.txtType.Name = "txtType"
         Me.txtType.ReadOnly = True
         Me.txtType.Size = New System.Drawing.Size(250, 20)
+        Me.txtType.TabStop = False
         Me.txtType.TabIndex = 3
         '
         'chkRequired

@@ -195,11 +195,11 @@ Partial Class UXFrmTestController
         '
         'TabControl1
         '
+        Me.TabControl1.Controls.Add(Me.TPAgentConfig)
         Me.TabControl1.Controls.Add(Me.TPTestAssemblies)
         Me.TabControl1.Controls.Add(Me.TPWorkflow)
         Me.TabControl1.Controls.Add(Me.TPTest)
         Me.TabControl1.Controls.Add(Me.TPTestResults)
-        Me.TabControl1.Controls.Add(Me.TPAgentConfig)
         Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControl1.Enabled = False
         Me.TabControl1.Location = New System.Drawing.Point(0, 24)
@@ -773,6 +773,7 @@ Partial Class UXFrmTestController
         '
         'dgUsers
         '
+        Me.dgUsers.AllowUserToAddRows = False
         Me.dgUsers.AutoGenerateColumns = False
         Me.dgUsers.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.UserNameDataGridViewTextBoxColumn1, Me.MachineDataGridViewTextBoxColumn1, Me.StartupTimeDataGridViewTextBoxColumn1, Me.SessionDataGridViewTextBoxColumn1})
         Me.dgUsers.DataSource = Me.MSP_EXT_NEW_AGENTBindingSource1

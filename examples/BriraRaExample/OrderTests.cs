@@ -13,7 +13,7 @@ namespace BriraRaExample
     {
         private readonly string server;
 
-        [WWCOETFParameter("server", true)]
+        [WWCOETFParameter("server", true, "localhost")]
         public OrderTests(string server)
         {
             this.server = server;

@@ -3,7 +3,8 @@
 ' timer answers them while they are open and keeps the text of each message box shown.
 <TestFixture()>
 Public Class ControllerTabTests
-    Private Const Db As String = "Data Source=127.0.0.1;Initial Catalog=WW COE Test Framework;Integrated Security=True"
+    ' The window's own connection string.
+    Private ReadOnly Db As String = System.Configuration.ConfigurationManager.ConnectionStrings("My.MySettings.ALTATO_Test_FrameworkConnectionString").ConnectionString
     Private ReadOnly Session1 As New Guid("11111111-1111-1111-1111-111111111111")
     Private ReadOnly Session2 As New Guid("22222222-2222-2222-2222-222222222222")
     Private copied As New List(Of String)
@@ -20,10 +21,8 @@ Public Class ControllerTabTests
         Dim appDir As String = IO.Path.GetDirectoryName(Application.ExecutablePath)
         For Each name As String In New String() {"ProjectServerTests.dll", "BriraRaExample.dll", "VBTests.dll"}
             Dim target As String = IO.Path.Combine(appDir, name)
-            If Not IO.File.Exists(target) Then
-                IO.File.Copy(IO.Path.Combine(TestContext.CurrentContext.TestDirectory, name), target)
-                copied.Add(target)
-            End If
+            IO.File.Copy(IO.Path.Combine(TestContext.CurrentContext.TestDirectory, name), target, True)
+            copied.Add(target)
         Next
     End Sub
 
@@ -71,7 +70,7 @@ Public Class ControllerTabTests
         ' The example is deleted before it was ever saved.
         tv.SelectedNode = tv.Nodes(1)
         Ctl(Of Button)("btnDeleteAssembly").PerformClick()
-        Click(frm, "menuSaveChanges_Click")
+        Click(frm, "menuSaveChanges")
         Assert.That(messages, Iz.Empty)
         Assert.That(Column("select Name from MSP_EXT_NEW_ASSEMBLY"), Iz.EqualTo(New Object() {"ProjectServerTests.dll"}))
     End Sub
@@ -91,7 +90,7 @@ Public Class ControllerTabTests
             "The class VBTests.NoDispose does not contain a Dispose method. Test classes should be derived from IDisposable."}))
         Assert.That(messages(4), Iz.EqualTo("No classes with the WWCOETF attribute were found in VBTests.dll."))
         Assert.That(Texts(Ctl(Of TreeView)("tvAssemblies").Nodes), Iz.EqualTo(New String() {"ProjectServerTests.dll"}))
-        Click(frm, "menuSaveChanges_Click")
+        Click(frm, "menuSaveChanges")
         Assert.That(Column("select Name from MSP_EXT_NEW_ASSEMBLY"), Iz.EqualTo(New Object() {"ProjectServerTests.dll"}))
     End Sub
 
@@ -103,7 +102,7 @@ Public Class ControllerTabTests
         Dim list As ListBox = Ctl(Of ListBox)("lbWorkflowCommands")
         PickCommand(cmds(0))
         Ctl(Of TreeView)("tvAvailableCommands").SelectedNode = cmds(1)
-        Click(frm, "tvAvailableCommands_DoubleClick")
+        Invoke(frm, "tvAvailableCommands_DoubleClick", Nothing, EventArgs.Empty)
         PickCommand(cmds(2))
         list.SelectedIndex = 2
         Ctl(Of Button)("btnUp").PerformClick()
@@ -115,7 +114,7 @@ Public Class ControllerTabTests
         AddWorkflow("Nightly")
         PickCommand(cmds(0))
         AddWorkflow("Smoke")
-        Click(frm, "menuSaveChanges_Click")
+        Click(frm, "menuSaveChanges")
         Assert.That(Column("select CommandName from MSP_EXT_NEW_WORKFLOWCOMMAND where Name = 'Nightly' order by ID"), Iz.EqualTo(New Object() {"Method6", "Method4"}))
         Assert.That(Column("select ClassName from MSP_EXT_NEW_WORKFLOW where Name = 'Smoke'"), Iz.EqualTo(New Object() {"ProjectServerTests.ProjectServer2003ProjPro"}))
 
@@ -125,7 +124,7 @@ Public Class ControllerTabTests
         Assert.That(Ctl(Of ListBox)("lbWorkflows").SelectedItem, Iz.EqualTo("Smoke"))
         PickCommand(cmds(1))
         Ctl(Of Button)("btnSaveWorkflow").PerformClick()
-        Click(frm, "menuSaveChanges_Click")
+        Click(frm, "menuSaveChanges")
         Assert.That(messages, Iz.Empty)
         Assert.That(Column("select Name from MSP_EXT_NEW_WORKFLOW"), Iz.EqualTo(New Object() {"Smoke"}))
         Assert.That(Column("select CommandName from MSP_EXT_NEW_WORKFLOWCOMMAND order by ID"), Iz.EqualTo(New Object() {"Method4", "Method5"}))
@@ -157,6 +156,7 @@ Public Class ControllerTabTests
             "PlaceOrder(customer as System.String, quantity as System.Int32, rush as System.Boolean)", "CancelOrder(orderId as System.Int32)"}))
         Assert.That(Texts(commands.Nodes(0).Nodes), Iz.EqualTo(New String() {"customer=", "quantity=1", "rush=False"}))
         Assert.That(Texts(constructors.Nodes), Iz.EqualTo(New String() {"Initialize(server as System.String)"}))
+        Assert.That(Texts(constructors.Nodes(0).Nodes), Iz.EqualTo(New String() {"server=localhost"}))
 
         EditParam(constructors, constructors.Nodes(0).Nodes(0), "srv1")
         EditParam(commands, commands.Nodes(0).Nodes(0), "ACME")
@@ -193,8 +193,10 @@ Public Class ControllerTabTests
         Ctl(Of Button)("btnUnselectAllUsers").PerformClick()
         Submit()
         Ctl(Of Button)("btnSelectAllUsers").PerformClick()
-        Submit()
+        ' A required value the user has cleared.
         Dim constructors As TreeView = Ctl(Of TreeView)("tvConstructors")
+        EditParam(constructors, constructors.Nodes(0).Nodes(0), "")
+        Submit()
         EditParam(constructors, constructors.Nodes(0).Nodes(0), "srv1")
         Submit()
 
@@ -308,7 +310,7 @@ Public Class ControllerTabTests
         Return items.Cast(Of Object)().Select(Function(o) If(TypeOf o Is TreeNode, CType(o, TreeNode).Text, o.ToString())).ToArray()
     End Function
 
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray args() As Object)
+    Private Sub Exec(ByVal sql As String, ByVal ParamArray args() As Object)
         Using cn As New SqlClient.SqlConnection(Db), cmd As New SqlClient.SqlCommand(sql, cn)
             For i As Integer = 0 To args.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, args(i))
@@ -318,16 +320,16 @@ Public Class ControllerTabTests
         End Using
     End Sub
 
-    Private Shared Function Row(ByVal sql As String) As Object()
+    Private Function Row(ByVal sql As String) As Object()
         Dim rows As List(Of Object()) = Query(sql)
         Return If(rows.Count = 0, Nothing, rows(0))
     End Function
 
-    Private Shared Function Column(ByVal sql As String) As Object()
+    Private Function Column(ByVal sql As String) As Object()
         Return Query(sql).Select(Function(r) r(0)).ToArray()
     End Function
 
-    Private Shared Function Query(ByVal sql As String) As List(Of Object())
+    Private Function Query(ByVal sql As String) As List(Of Object())
         Dim rows As New List(Of Object())
         Using cn As New SqlClient.SqlConnection(Db), cmd As New SqlClient.SqlCommand(sql, cn)
             cn.Open()

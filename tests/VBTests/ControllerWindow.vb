@@ -4,9 +4,21 @@
 ''' </summary>
 Public Module ControllerWindow
     Private Const Members As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+    Public Const ConnectionSetting As String = "ALTATO_Test_FrameworkConnectionString"
 
-    ''' <summary>Creates the main window and shows it, which runs its Load (splash, connect, fill).</summary>
-    Public Function OpenWindow() As Form
+    ''' <summary>The connection string of the controller's database in tests/VBTests/App.config.</summary>
+    Public Function ConnectionString() As String
+        Return System.Configuration.ConfigurationManager.ConnectionStrings("My.MySettings." & ConnectionSetting).ConnectionString
+    End Function
+
+    ''' <summary>
+    ''' Creates the main window and shows it, which runs its Load (splash, connect, fill) with the
+    ''' given connection string, or else the one of the test config. On Mono, My.Settings under
+    ''' NUnit does not read the test assembly's config file, so the setting is given here.
+    ''' </summary>
+    Public Function OpenWindow(Optional ByVal connStr As String = Nothing) As Form
+        Dim settings As System.Configuration.ApplicationSettingsBase = GetType(TestFrameworkController.UXFrmTestController).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing, Nothing)
+        settings(ConnectionSetting) = If(connStr, ConnectionString())
         Dim frm As New TestFrameworkController.UXFrmTestController()
         frm.Show()
         Application.DoEvents()
@@ -43,9 +55,9 @@ Public Module ControllerWindow
         Return frm.GetType().InvokeMember(name, BindingFlags.InvokeMethod Or Members, Nothing, frm, args)
     End Function
 
-    ''' <summary>Calls an event handler such as "menuSaveChanges_Click" with (control, EventArgs.Empty).</summary>
-    Public Sub Click(ByVal frm As Object, ByVal handler As String, Optional ByVal sender As Object = Nothing)
-        Invoke(frm, handler, sender, EventArgs.Empty)
+    ''' <summary>Clicks the window's menu item of this name, e.g. Click(frm, "menuSaveChanges"), as a user does.</summary>
+    Public Sub Click(ByVal frm As Object, ByVal menuItem As String)
+        Member(Of ToolStripItem)(frm, menuItem).PerformClick()
         Application.DoEvents()
     End Sub
 
