@@ -4,7 +4,7 @@
 # with its identity file, and the database host name that the load-test console names.
 ROOT=$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)
 need=""
-for p in mono-devel xvfb xauth gss-ntlmssp; do
+for p in mono-devel xvfb xauth gss-ntlmssp curl; do
     dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
 done
 if [ -n "$need" ]; then
