@@ -1,6 +1,3 @@
-Imports System.Data.SqlClient
-Imports LoadTestingController
-
 ' The load-test console as the program starts it, shown under Xvfb, against the SQL Server stand-in
 ' that answers for dbhost.example (scripts/test.sh maps the name to this machine).
 <TestFixture()>
