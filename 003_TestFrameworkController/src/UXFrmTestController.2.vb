@@ -163,6 +163,7 @@ Partial Public Class UXFrmTestController
             ' workflow.
             Me.txtWorkflowName.Text = ""
             Me.lbWorkflowCommands.Items.Clear()
+            lbWorkflowCommands_SelectedIndexChanged(Nothing, Nothing)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -234,9 +235,9 @@ Partial Public Class UXFrmTestController
             Dim s As String = Me.lbWorkflowCommands.Items(Me.lbWorkflowCommands.SelectedIndex).ToString
             Dim i As Integer = Me.lbWorkflowCommands.SelectedIndex
             ' Example: A,B,C with C selected (i = 2) becomes A,C,B,C after the insert; removing
-            ' the original C gives A,C,B and index 1 is selected.
+            ' the original C, now at i + 1, gives A,C,B and index 1 is selected.
             Me.lbWorkflowCommands.Items.Insert(i - 1, s)
-            Me.lbWorkflowCommands.Items.RemoveAt(Me.lbWorkflowCommands.SelectedIndex)
+            Me.lbWorkflowCommands.Items.RemoveAt(i + 1)
             Me.lbWorkflowCommands.SelectedIndex = i - 1
         End If
     End Sub
@@ -273,6 +274,8 @@ Partial Public Class UXFrmTestController
         ' Cleared before the null check so that deselecting a workflow also empties the list,
         ' which unfreezes the available-commands tree.
         Me.lbWorkflowCommands.Items.Clear()
+        ' Clear raises no SelectedIndexChanged, so the command buttons are updated here.
+        lbWorkflowCommands_SelectedIndexChanged(Nothing, Nothing)
 
         If Me.lbWorkflows.SelectedItem Is Nothing Then
             Me.btnDeleteWorkflow.Enabled = False

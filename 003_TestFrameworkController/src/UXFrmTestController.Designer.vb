@@ -29,35 +29,56 @@ Partial Class UXFrmTestController
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TPTestAssemblies = New System.Windows.Forms.TabPage()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.txtAssemblyName = New System.Windows.Forms.TextBox()
+        Me.Label14 = New System.Windows.Forms.Label()
         Me.btnBrowseAssembly = New System.Windows.Forms.Button()
         Me.btnAddAssembly = New System.Windows.Forms.Button()
         Me.tvAssemblies = New System.Windows.Forms.TreeView()
         Me.btnDeleteAssembly = New System.Windows.Forms.Button()
         Me.TPWorkflow = New System.Windows.Forms.TabPage()
         Me.tvAvailableCommands = New System.Windows.Forms.TreeView()
+        Me.Label15 = New System.Windows.Forms.Label()
         Me.btnAddCmd = New System.Windows.Forms.Button()
         Me.lbWorkflowCommands = New System.Windows.Forms.ListBox()
+        Me.Label20 = New System.Windows.Forms.Label()
         Me.btnUp = New System.Windows.Forms.Button()
         Me.btnDown = New System.Windows.Forms.Button()
         Me.btnDeleteCmd = New System.Windows.Forms.Button()
+        Me.Workflows = New System.Windows.Forms.GroupBox()
         Me.txtWorkflowName = New System.Windows.Forms.TextBox()
+        Me.Label18 = New System.Windows.Forms.Label()
         Me.btnAddWorkflow = New System.Windows.Forms.Button()
         Me.lbWorkflows = New System.Windows.Forms.ListBox()
+        Me.Label19 = New System.Windows.Forms.Label()
         Me.btnDeleteWorkflow = New System.Windows.Forms.Button()
         Me.btnSaveWorkflow = New System.Windows.Forms.Button()
         Me.TPTest = New System.Windows.Forms.TabPage()
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.cbWorkflow = New System.Windows.Forms.ComboBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
         Me.txtAssembly = New System.Windows.Forms.TextBox()
+        Me.Label21 = New System.Windows.Forms.Label()
         Me.txtClass = New System.Windows.Forms.TextBox()
+        Me.Label22 = New System.Windows.Forms.Label()
         Me.tvCommands = New System.Windows.Forms.TreeView()
+        Me.Label24 = New System.Windows.Forms.Label()
         Me.tvConstructors = New System.Windows.Forms.TreeView()
+        Me.Label3 = New System.Windows.Forms.Label()
         Me.txtTestName = New System.Windows.Forms.TextBox()
+        Me.Label27 = New System.Windows.Forms.Label()
         Me.txtDescription = New System.Windows.Forms.TextBox()
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox()
+        Me.Label26 = New System.Windows.Forms.Label()
         Me.chkExecuteOnce = New System.Windows.Forms.CheckBox()
         Me.txtDuration = New System.Windows.Forms.TextBox()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.Label23 = New System.Windows.Forms.Label()
         Me.chkExecuteImmediate = New System.Windows.Forms.CheckBox()
         Me.dtpStart = New System.Windows.Forms.DateTimePicker()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
         Me.dgSessions = New System.Windows.Forms.DataGridView()
         Me.UserNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.MachineDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -90,7 +111,9 @@ Partial Class UXFrmTestController
         Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.MSP_EXT_NEW_GetAllAgentTestsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TPAgentConfig = New System.Windows.Forms.TabPage()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.txtConnStr = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
         Me.dgUsers = New System.Windows.Forms.DataGridView()
         Me.UserNameDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.MachineDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -115,8 +138,13 @@ Partial Class UXFrmTestController
         Me.StatusStrip1.SuspendLayout()
         Me.TabControl1.SuspendLayout()
         Me.TPTestAssemblies.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
         Me.TPWorkflow.SuspendLayout()
+        Me.Workflows.SuspendLayout()
         Me.TPTest.SuspendLayout()
+        Me.GroupBox5.SuspendLayout()
+        Me.GroupBox6.SuspendLayout()
+        Me.GroupBox7.SuspendLayout()
         CType(Me.dgSessions, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MSP_EXT_NEW_AGENTBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ALTATO_Test_FrameworkDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -126,6 +154,7 @@ Partial Class UXFrmTestController
         CType(Me.MSP_EXT_NEW_GetAllAgentTestsDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MSP_EXT_NEW_GetAllAgentTestsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TPAgentConfig.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
         CType(Me.dgUsers, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MSP_EXT_NEW_AGENTBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -210,9 +239,7 @@ Partial Class UXFrmTestController
         '
         'TPTestAssemblies
         '
-        Me.TPTestAssemblies.Controls.Add(Me.txtAssemblyName)
-        Me.TPTestAssemblies.Controls.Add(Me.btnBrowseAssembly)
-        Me.TPTestAssemblies.Controls.Add(Me.btnAddAssembly)
+        Me.TPTestAssemblies.Controls.Add(Me.GroupBox4)
         Me.TPTestAssemblies.Controls.Add(Me.tvAssemblies)
         Me.TPTestAssemblies.Controls.Add(Me.btnDeleteAssembly)
         Me.TPTestAssemblies.Location = New System.Drawing.Point(4, 22)
@@ -223,16 +250,38 @@ Partial Class UXFrmTestController
         Me.TPTestAssemblies.Text = "Test Assemblies"
         Me.TPTestAssemblies.UseVisualStyleBackColor = True
         '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.Label14)
+        Me.GroupBox4.Controls.Add(Me.txtAssemblyName)
+        Me.GroupBox4.Controls.Add(Me.btnBrowseAssembly)
+        Me.GroupBox4.Controls.Add(Me.btnAddAssembly)
+        Me.GroupBox4.Location = New System.Drawing.Point(12, 6)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(766, 50)
+        Me.GroupBox4.TabIndex = 0
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "Test Assembly"
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(6, 22)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(82, 13)
+        Me.Label14.TabIndex = 6
+        Me.Label14.Text = "Assembly Name"
+        '
         'txtAssemblyName
         '
-        Me.txtAssemblyName.Location = New System.Drawing.Point(12, 12)
+        Me.txtAssemblyName.Location = New System.Drawing.Point(94, 19)
         Me.txtAssemblyName.Name = "txtAssemblyName"
-        Me.txtAssemblyName.Size = New System.Drawing.Size(500, 20)
+        Me.txtAssemblyName.Size = New System.Drawing.Size(420, 20)
         Me.txtAssemblyName.TabIndex = 0
         '
         'btnBrowseAssembly
         '
-        Me.btnBrowseAssembly.Location = New System.Drawing.Point(520, 10)
+        Me.btnBrowseAssembly.Location = New System.Drawing.Point(522, 17)
         Me.btnBrowseAssembly.Name = "btnBrowseAssembly"
         Me.btnBrowseAssembly.Size = New System.Drawing.Size(75, 23)
         Me.btnBrowseAssembly.TabIndex = 1
@@ -242,7 +291,7 @@ Partial Class UXFrmTestController
         'btnAddAssembly
         '
         Me.btnAddAssembly.Enabled = False
-        Me.btnAddAssembly.Location = New System.Drawing.Point(601, 10)
+        Me.btnAddAssembly.Location = New System.Drawing.Point(603, 17)
         Me.btnAddAssembly.Name = "btnAddAssembly"
         Me.btnAddAssembly.Size = New System.Drawing.Size(75, 23)
         Me.btnAddAssembly.TabIndex = 2
@@ -252,15 +301,15 @@ Partial Class UXFrmTestController
         'tvAssemblies
         '
         Me.tvAssemblies.HideSelection = False
-        Me.tvAssemblies.Location = New System.Drawing.Point(12, 40)
+        Me.tvAssemblies.Location = New System.Drawing.Point(12, 64)
         Me.tvAssemblies.Name = "tvAssemblies"
-        Me.tvAssemblies.Size = New System.Drawing.Size(583, 470)
+        Me.tvAssemblies.Size = New System.Drawing.Size(583, 446)
         Me.tvAssemblies.TabIndex = 3
         '
         'btnDeleteAssembly
         '
         Me.btnDeleteAssembly.Enabled = False
-        Me.btnDeleteAssembly.Location = New System.Drawing.Point(601, 40)
+        Me.btnDeleteAssembly.Location = New System.Drawing.Point(601, 64)
         Me.btnDeleteAssembly.Name = "btnDeleteAssembly"
         Me.btnDeleteAssembly.Size = New System.Drawing.Size(75, 23)
         Me.btnDeleteAssembly.TabIndex = 4
@@ -269,17 +318,15 @@ Partial Class UXFrmTestController
         '
         'TPWorkflow
         '
+        Me.TPWorkflow.Controls.Add(Me.Label15)
         Me.TPWorkflow.Controls.Add(Me.tvAvailableCommands)
         Me.TPWorkflow.Controls.Add(Me.btnAddCmd)
+        Me.TPWorkflow.Controls.Add(Me.Label20)
         Me.TPWorkflow.Controls.Add(Me.lbWorkflowCommands)
         Me.TPWorkflow.Controls.Add(Me.btnUp)
         Me.TPWorkflow.Controls.Add(Me.btnDown)
         Me.TPWorkflow.Controls.Add(Me.btnDeleteCmd)
-        Me.TPWorkflow.Controls.Add(Me.txtWorkflowName)
-        Me.TPWorkflow.Controls.Add(Me.btnAddWorkflow)
-        Me.TPWorkflow.Controls.Add(Me.lbWorkflows)
-        Me.TPWorkflow.Controls.Add(Me.btnDeleteWorkflow)
-        Me.TPWorkflow.Controls.Add(Me.btnSaveWorkflow)
+        Me.TPWorkflow.Controls.Add(Me.Workflows)
         Me.TPWorkflow.Location = New System.Drawing.Point(4, 22)
         Me.TPWorkflow.Name = "TPWorkflow"
         Me.TPWorkflow.Padding = New System.Windows.Forms.Padding(3)
@@ -288,36 +335,54 @@ Partial Class UXFrmTestController
         Me.TPWorkflow.Text = "Workflows"
         Me.TPWorkflow.UseVisualStyleBackColor = True
         '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Location = New System.Drawing.Point(12, 8)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(103, 13)
+        Me.Label15.TabIndex = 11
+        Me.Label15.Text = "Available Commands"
+        '
         'tvAvailableCommands
         '
         Me.tvAvailableCommands.HideSelection = False
-        Me.tvAvailableCommands.Location = New System.Drawing.Point(12, 12)
+        Me.tvAvailableCommands.Location = New System.Drawing.Point(12, 26)
         Me.tvAvailableCommands.Name = "tvAvailableCommands"
-        Me.tvAvailableCommands.Size = New System.Drawing.Size(300, 498)
+        Me.tvAvailableCommands.Size = New System.Drawing.Size(300, 484)
         Me.tvAvailableCommands.TabIndex = 0
         '
         'btnAddCmd
         '
         Me.btnAddCmd.Enabled = False
-        Me.btnAddCmd.Location = New System.Drawing.Point(320, 12)
+        Me.btnAddCmd.Location = New System.Drawing.Point(320, 26)
         Me.btnAddCmd.Name = "btnAddCmd"
         Me.btnAddCmd.Size = New System.Drawing.Size(75, 23)
         Me.btnAddCmd.TabIndex = 1
         Me.btnAddCmd.Text = "Add >"
         Me.btnAddCmd.UseVisualStyleBackColor = True
         '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.Location = New System.Drawing.Point(403, 8)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(59, 13)
+        Me.Label20.TabIndex = 12
+        Me.Label20.Text = "Commands"
+        '
         'lbWorkflowCommands
         '
         Me.lbWorkflowCommands.FormattingEnabled = True
-        Me.lbWorkflowCommands.Location = New System.Drawing.Point(403, 12)
+        Me.lbWorkflowCommands.Location = New System.Drawing.Point(403, 26)
         Me.lbWorkflowCommands.Name = "lbWorkflowCommands"
-        Me.lbWorkflowCommands.Size = New System.Drawing.Size(250, 225)
+        Me.lbWorkflowCommands.Size = New System.Drawing.Size(250, 186)
         Me.lbWorkflowCommands.TabIndex = 2
         '
         'btnUp
         '
         Me.btnUp.Enabled = False
-        Me.btnUp.Location = New System.Drawing.Point(661, 12)
+        Me.btnUp.Location = New System.Drawing.Point(661, 26)
         Me.btnUp.Name = "btnUp"
         Me.btnUp.Size = New System.Drawing.Size(75, 23)
         Me.btnUp.TabIndex = 3
@@ -327,7 +392,7 @@ Partial Class UXFrmTestController
         'btnDown
         '
         Me.btnDown.Enabled = False
-        Me.btnDown.Location = New System.Drawing.Point(661, 41)
+        Me.btnDown.Location = New System.Drawing.Point(661, 55)
         Me.btnDown.Name = "btnDown"
         Me.btnDown.Size = New System.Drawing.Size(75, 23)
         Me.btnDown.TabIndex = 4
@@ -337,16 +402,41 @@ Partial Class UXFrmTestController
         'btnDeleteCmd
         '
         Me.btnDeleteCmd.Enabled = False
-        Me.btnDeleteCmd.Location = New System.Drawing.Point(661, 70)
+        Me.btnDeleteCmd.Location = New System.Drawing.Point(661, 84)
         Me.btnDeleteCmd.Name = "btnDeleteCmd"
         Me.btnDeleteCmd.Size = New System.Drawing.Size(75, 23)
         Me.btnDeleteCmd.TabIndex = 5
         Me.btnDeleteCmd.Text = "Delete"
         Me.btnDeleteCmd.UseVisualStyleBackColor = True
         '
+        'Workflows
+        '
+        Me.Workflows.Controls.Add(Me.Label18)
+        Me.Workflows.Controls.Add(Me.txtWorkflowName)
+        Me.Workflows.Controls.Add(Me.btnAddWorkflow)
+        Me.Workflows.Controls.Add(Me.Label19)
+        Me.Workflows.Controls.Add(Me.lbWorkflows)
+        Me.Workflows.Controls.Add(Me.btnDeleteWorkflow)
+        Me.Workflows.Controls.Add(Me.btnSaveWorkflow)
+        Me.Workflows.Location = New System.Drawing.Point(397, 220)
+        Me.Workflows.Name = "Workflows"
+        Me.Workflows.Size = New System.Drawing.Size(381, 290)
+        Me.Workflows.TabIndex = 6
+        Me.Workflows.TabStop = False
+        Me.Workflows.Text = "Workflows"
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.Location = New System.Drawing.Point(6, 18)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(83, 13)
+        Me.Label18.TabIndex = 14
+        Me.Label18.Text = "Workflow Name"
+        '
         'txtWorkflowName
         '
-        Me.txtWorkflowName.Location = New System.Drawing.Point(403, 247)
+        Me.txtWorkflowName.Location = New System.Drawing.Point(6, 34)
         Me.txtWorkflowName.Name = "txtWorkflowName"
         Me.txtWorkflowName.Size = New System.Drawing.Size(250, 20)
         Me.txtWorkflowName.TabIndex = 6
@@ -354,25 +444,34 @@ Partial Class UXFrmTestController
         'btnAddWorkflow
         '
         Me.btnAddWorkflow.Enabled = False
-        Me.btnAddWorkflow.Location = New System.Drawing.Point(661, 245)
+        Me.btnAddWorkflow.Location = New System.Drawing.Point(264, 32)
         Me.btnAddWorkflow.Name = "btnAddWorkflow"
         Me.btnAddWorkflow.Size = New System.Drawing.Size(100, 23)
         Me.btnAddWorkflow.TabIndex = 7
         Me.btnAddWorkflow.Text = "Add Workflow"
         Me.btnAddWorkflow.UseVisualStyleBackColor = True
         '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.Location = New System.Drawing.Point(6, 60)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(99, 13)
+        Me.Label19.TabIndex = 15
+        Me.Label19.Text = "Existing Workflows"
+        '
         'lbWorkflows
         '
         Me.lbWorkflows.FormattingEnabled = True
-        Me.lbWorkflows.Location = New System.Drawing.Point(403, 277)
+        Me.lbWorkflows.Location = New System.Drawing.Point(6, 76)
         Me.lbWorkflows.Name = "lbWorkflows"
-        Me.lbWorkflows.Size = New System.Drawing.Size(250, 225)
+        Me.lbWorkflows.Size = New System.Drawing.Size(250, 199)
         Me.lbWorkflows.TabIndex = 8
         '
         'btnDeleteWorkflow
         '
         Me.btnDeleteWorkflow.Enabled = False
-        Me.btnDeleteWorkflow.Location = New System.Drawing.Point(661, 277)
+        Me.btnDeleteWorkflow.Location = New System.Drawing.Point(264, 76)
         Me.btnDeleteWorkflow.Name = "btnDeleteWorkflow"
         Me.btnDeleteWorkflow.Size = New System.Drawing.Size(100, 23)
         Me.btnDeleteWorkflow.TabIndex = 9
@@ -382,7 +481,7 @@ Partial Class UXFrmTestController
         'btnSaveWorkflow
         '
         Me.btnSaveWorkflow.Enabled = False
-        Me.btnSaveWorkflow.Location = New System.Drawing.Point(661, 306)
+        Me.btnSaveWorkflow.Location = New System.Drawing.Point(264, 105)
         Me.btnSaveWorkflow.Name = "btnSaveWorkflow"
         Me.btnSaveWorkflow.Size = New System.Drawing.Size(100, 23)
         Me.btnSaveWorkflow.TabIndex = 10
@@ -391,17 +490,18 @@ Partial Class UXFrmTestController
         '
         'TPTest
         '
-        Me.TPTest.Controls.Add(Me.cbWorkflow)
-        Me.TPTest.Controls.Add(Me.txtAssembly)
-        Me.TPTest.Controls.Add(Me.txtClass)
+        Me.TPTest.Controls.Add(Me.GroupBox5)
+        Me.TPTest.Controls.Add(Me.Label24)
         Me.TPTest.Controls.Add(Me.tvCommands)
+        Me.TPTest.Controls.Add(Me.Label3)
         Me.TPTest.Controls.Add(Me.tvConstructors)
+        Me.TPTest.Controls.Add(Me.Label27)
         Me.TPTest.Controls.Add(Me.txtTestName)
+        Me.TPTest.Controls.Add(Me.Label26)
         Me.TPTest.Controls.Add(Me.txtDescription)
-        Me.TPTest.Controls.Add(Me.chkExecuteOnce)
-        Me.TPTest.Controls.Add(Me.txtDuration)
-        Me.TPTest.Controls.Add(Me.chkExecuteImmediate)
-        Me.TPTest.Controls.Add(Me.dtpStart)
+        Me.TPTest.Controls.Add(Me.GroupBox6)
+        Me.TPTest.Controls.Add(Me.GroupBox7)
+        Me.TPTest.Controls.Add(Me.Label1)
         Me.TPTest.Controls.Add(Me.dgSessions)
         Me.TPTest.Controls.Add(Me.btnSelectAllUsers)
         Me.TPTest.Controls.Add(Me.btnUnselectAllUsers)
@@ -414,100 +514,239 @@ Partial Class UXFrmTestController
         Me.TPTest.Text = "Test"
         Me.TPTest.UseVisualStyleBackColor = True
         '
+        'GroupBox5
+        '
+        Me.GroupBox5.Controls.Add(Me.Label16)
+        Me.GroupBox5.Controls.Add(Me.Label17)
+        Me.GroupBox5.Controls.Add(Me.cbWorkflow)
+        Me.GroupBox5.Controls.Add(Me.Label21)
+        Me.GroupBox5.Controls.Add(Me.txtAssembly)
+        Me.GroupBox5.Controls.Add(Me.Label22)
+        Me.GroupBox5.Controls.Add(Me.txtClass)
+        Me.GroupBox5.Location = New System.Drawing.Point(12, 4)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(766, 66)
+        Me.GroupBox5.TabIndex = 0
+        Me.GroupBox5.TabStop = False
+        Me.GroupBox5.Text = "Workflow"
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.Location = New System.Drawing.Point(6, 18)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(290, 13)
+        Me.Label16.TabIndex = 16
+        Me.Label16.Text = "Select a workflow; its assembly and class are filled in."
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Location = New System.Drawing.Point(6, 41)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(52, 13)
+        Me.Label17.TabIndex = 17
+        Me.Label17.Text = "Workflow"
+        '
         'cbWorkflow
         '
         Me.cbWorkflow.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbWorkflow.FormattingEnabled = True
-        Me.cbWorkflow.Location = New System.Drawing.Point(12, 12)
+        Me.cbWorkflow.Location = New System.Drawing.Point(64, 38)
         Me.cbWorkflow.Name = "cbWorkflow"
-        Me.cbWorkflow.Size = New System.Drawing.Size(250, 21)
+        Me.cbWorkflow.Size = New System.Drawing.Size(190, 21)
         Me.cbWorkflow.TabIndex = 0
+        '
+        'Label21
+        '
+        Me.Label21.AutoSize = True
+        Me.Label21.Location = New System.Drawing.Point(262, 41)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(51, 13)
+        Me.Label21.TabIndex = 18
+        Me.Label21.Text = "Assembly"
         '
         'txtAssembly
         '
-        Me.txtAssembly.Location = New System.Drawing.Point(270, 12)
+        Me.txtAssembly.Location = New System.Drawing.Point(316, 38)
         Me.txtAssembly.Name = "txtAssembly"
         Me.txtAssembly.ReadOnly = True
-        Me.txtAssembly.Size = New System.Drawing.Size(250, 20)
+        Me.txtAssembly.Size = New System.Drawing.Size(190, 20)
         Me.txtAssembly.TabIndex = 1
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.Location = New System.Drawing.Point(514, 41)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(32, 13)
+        Me.Label22.TabIndex = 19
+        Me.Label22.Text = "Class"
         '
         'txtClass
         '
-        Me.txtClass.Location = New System.Drawing.Point(528, 12)
+        Me.txtClass.Location = New System.Drawing.Point(550, 38)
         Me.txtClass.Name = "txtClass"
         Me.txtClass.ReadOnly = True
-        Me.txtClass.Size = New System.Drawing.Size(250, 20)
+        Me.txtClass.Size = New System.Drawing.Size(210, 20)
         Me.txtClass.TabIndex = 2
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.Location = New System.Drawing.Point(12, 74)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(59, 13)
+        Me.Label24.TabIndex = 20
+        Me.Label24.Text = "Commands"
         '
         'tvCommands
         '
-        Me.tvCommands.Location = New System.Drawing.Point(12, 40)
+        Me.tvCommands.Location = New System.Drawing.Point(12, 90)
         Me.tvCommands.Name = "tvCommands"
-        Me.tvCommands.Size = New System.Drawing.Size(379, 200)
+        Me.tvCommands.Size = New System.Drawing.Size(379, 148)
         Me.tvCommands.TabIndex = 3
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(399, 74)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(66, 13)
+        Me.Label3.TabIndex = 21
+        Me.Label3.Text = "Constructors"
         '
         'tvConstructors
         '
-        Me.tvConstructors.Location = New System.Drawing.Point(399, 40)
+        Me.tvConstructors.Location = New System.Drawing.Point(399, 90)
         Me.tvConstructors.Name = "tvConstructors"
-        Me.tvConstructors.Size = New System.Drawing.Size(379, 200)
+        Me.tvConstructors.Size = New System.Drawing.Size(379, 148)
         Me.tvConstructors.TabIndex = 4
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.Location = New System.Drawing.Point(12, 244)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(59, 13)
+        Me.Label27.TabIndex = 22
+        Me.Label27.Text = "Test Name"
         '
         'txtTestName
         '
-        Me.txtTestName.Location = New System.Drawing.Point(12, 248)
+        Me.txtTestName.Location = New System.Drawing.Point(12, 260)
         Me.txtTestName.Name = "txtTestName"
         Me.txtTestName.Size = New System.Drawing.Size(379, 20)
         Me.txtTestName.TabIndex = 5
         '
+        'Label26
+        '
+        Me.Label26.AutoSize = True
+        Me.Label26.Location = New System.Drawing.Point(399, 244)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(60, 13)
+        Me.Label26.TabIndex = 23
+        Me.Label26.Text = "Description"
+        '
         'txtDescription
         '
-        Me.txtDescription.Location = New System.Drawing.Point(399, 248)
+        Me.txtDescription.Location = New System.Drawing.Point(399, 260)
         Me.txtDescription.Name = "txtDescription"
         Me.txtDescription.Size = New System.Drawing.Size(379, 20)
         Me.txtDescription.TabIndex = 6
+        '
+        'GroupBox6
+        '
+        Me.GroupBox6.Controls.Add(Me.chkExecuteOnce)
+        Me.GroupBox6.Controls.Add(Me.Label23)
+        Me.GroupBox6.Controls.Add(Me.txtDuration)
+        Me.GroupBox6.Location = New System.Drawing.Point(12, 286)
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.Size = New System.Drawing.Size(300, 48)
+        Me.GroupBox6.TabIndex = 7
+        Me.GroupBox6.TabStop = False
+        Me.GroupBox6.Text = "Duration"
         '
         'chkExecuteOnce
         '
         Me.chkExecuteOnce.AutoSize = True
         Me.chkExecuteOnce.Checked = True
         Me.chkExecuteOnce.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.chkExecuteOnce.Location = New System.Drawing.Point(12, 278)
+        Me.chkExecuteOnce.Location = New System.Drawing.Point(6, 20)
         Me.chkExecuteOnce.Name = "chkExecuteOnce"
         Me.chkExecuteOnce.Size = New System.Drawing.Size(92, 17)
         Me.chkExecuteOnce.TabIndex = 7
         Me.chkExecuteOnce.Text = "Execute Once"
         Me.chkExecuteOnce.UseVisualStyleBackColor = True
         '
+        'Label23
+        '
+        Me.Label23.AutoSize = True
+        Me.Label23.Location = New System.Drawing.Point(120, 21)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(47, 13)
+        Me.Label23.TabIndex = 25
+        Me.Label23.Text = "Duration"
+        '
         'txtDuration
         '
         Me.txtDuration.Enabled = False
-        Me.txtDuration.Location = New System.Drawing.Point(110, 276)
+        Me.txtDuration.Location = New System.Drawing.Point(175, 18)
         Me.txtDuration.Name = "txtDuration"
         Me.txtDuration.Size = New System.Drawing.Size(80, 20)
         Me.txtDuration.TabIndex = 8
+        '
+        'GroupBox7
+        '
+        Me.GroupBox7.Controls.Add(Me.chkExecuteImmediate)
+        Me.GroupBox7.Controls.Add(Me.Label25)
+        Me.GroupBox7.Controls.Add(Me.dtpStart)
+        Me.GroupBox7.Location = New System.Drawing.Point(320, 286)
+        Me.GroupBox7.Name = "GroupBox7"
+        Me.GroupBox7.Size = New System.Drawing.Size(352, 48)
+        Me.GroupBox7.TabIndex = 9
+        Me.GroupBox7.TabStop = False
+        Me.GroupBox7.Text = "Start"
         '
         'chkExecuteImmediate
         '
         Me.chkExecuteImmediate.AutoSize = True
         Me.chkExecuteImmediate.Checked = True
         Me.chkExecuteImmediate.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.chkExecuteImmediate.Location = New System.Drawing.Point(210, 278)
+        Me.chkExecuteImmediate.Location = New System.Drawing.Point(6, 20)
         Me.chkExecuteImmediate.Name = "chkExecuteImmediate"
         Me.chkExecuteImmediate.Size = New System.Drawing.Size(121, 17)
         Me.chkExecuteImmediate.TabIndex = 9
         Me.chkExecuteImmediate.Text = "Execute Immediately"
         Me.chkExecuteImmediate.UseVisualStyleBackColor = True
         '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Location = New System.Drawing.Point(140, 21)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(55, 13)
+        Me.Label25.TabIndex = 27
+        Me.Label25.Text = "Start Time"
+        '
         'dtpStart
         '
         Me.dtpStart.CustomFormat = "yyyy-MM-dd HH:mm:ss"
         Me.dtpStart.Enabled = False
         Me.dtpStart.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        Me.dtpStart.Location = New System.Drawing.Point(340, 276)
+        Me.dtpStart.Location = New System.Drawing.Point(202, 18)
         Me.dtpStart.Name = "dtpStart"
-        Me.dtpStart.Size = New System.Drawing.Size(180, 20)
+        Me.dtpStart.Size = New System.Drawing.Size(140, 20)
         Me.dtpStart.TabIndex = 10
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 340)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(40, 13)
+        Me.Label1.TabIndex = 28
+        Me.Label1.Text = "Agents"
         '
         'dgSessions
         '
@@ -516,11 +755,11 @@ Partial Class UXFrmTestController
         Me.dgSessions.AutoGenerateColumns = False
         Me.dgSessions.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.UserNameDataGridViewTextBoxColumn, Me.MachineDataGridViewTextBoxColumn, Me.StartupTimeDataGridViewTextBoxColumn, Me.SessionDataGridViewTextBoxColumn})
         Me.dgSessions.DataSource = Me.MSP_EXT_NEW_AGENTBindingSource
-        Me.dgSessions.Location = New System.Drawing.Point(12, 306)
+        Me.dgSessions.Location = New System.Drawing.Point(12, 356)
         Me.dgSessions.Name = "dgSessions"
         Me.dgSessions.ReadOnly = True
         Me.dgSessions.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.dgSessions.Size = New System.Drawing.Size(660, 204)
+        Me.dgSessions.Size = New System.Drawing.Size(660, 154)
         Me.dgSessions.TabIndex = 11
         '
         'UserNameDataGridViewTextBoxColumn
@@ -563,7 +802,7 @@ Partial Class UXFrmTestController
         '
         'btnSelectAllUsers
         '
-        Me.btnSelectAllUsers.Location = New System.Drawing.Point(680, 306)
+        Me.btnSelectAllUsers.Location = New System.Drawing.Point(680, 356)
         Me.btnSelectAllUsers.Name = "btnSelectAllUsers"
         Me.btnSelectAllUsers.Size = New System.Drawing.Size(98, 23)
         Me.btnSelectAllUsers.TabIndex = 12
@@ -572,7 +811,7 @@ Partial Class UXFrmTestController
         '
         'btnUnselectAllUsers
         '
-        Me.btnUnselectAllUsers.Location = New System.Drawing.Point(680, 335)
+        Me.btnUnselectAllUsers.Location = New System.Drawing.Point(680, 385)
         Me.btnUnselectAllUsers.Name = "btnUnselectAllUsers"
         Me.btnUnselectAllUsers.Size = New System.Drawing.Size(98, 23)
         Me.btnUnselectAllUsers.TabIndex = 13
@@ -752,7 +991,8 @@ Partial Class UXFrmTestController
         '
         'TPAgentConfig
         '
-        Me.TPAgentConfig.Controls.Add(Me.txtConnStr)
+        Me.TPAgentConfig.Controls.Add(Me.GroupBox1)
+        Me.TPAgentConfig.Controls.Add(Me.Label2)
         Me.TPAgentConfig.Controls.Add(Me.dgUsers)
         Me.TPAgentConfig.Controls.Add(Me.btnUpdateAgents)
         Me.TPAgentConfig.Location = New System.Drawing.Point(4, 22)
@@ -763,13 +1003,32 @@ Partial Class UXFrmTestController
         Me.TPAgentConfig.Text = "Agent Configuration"
         Me.TPAgentConfig.UseVisualStyleBackColor = True
         '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.txtConnStr)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 6)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(766, 48)
+        Me.GroupBox1.TabIndex = 0
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Database Connection"
+        '
         'txtConnStr
         '
-        Me.txtConnStr.Location = New System.Drawing.Point(12, 12)
+        Me.txtConnStr.Location = New System.Drawing.Point(6, 19)
         Me.txtConnStr.Name = "txtConnStr"
         Me.txtConnStr.ReadOnly = True
-        Me.txtConnStr.Size = New System.Drawing.Size(660, 20)
+        Me.txtConnStr.Size = New System.Drawing.Size(754, 20)
         Me.txtConnStr.TabIndex = 0
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(12, 60)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(40, 13)
+        Me.Label2.TabIndex = 4
+        Me.Label2.Text = "Agents"
         '
         'dgUsers
         '
@@ -777,9 +1036,9 @@ Partial Class UXFrmTestController
         Me.dgUsers.AutoGenerateColumns = False
         Me.dgUsers.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.UserNameDataGridViewTextBoxColumn1, Me.MachineDataGridViewTextBoxColumn1, Me.StartupTimeDataGridViewTextBoxColumn1, Me.SessionDataGridViewTextBoxColumn1})
         Me.dgUsers.DataSource = Me.MSP_EXT_NEW_AGENTBindingSource1
-        Me.dgUsers.Location = New System.Drawing.Point(12, 40)
+        Me.dgUsers.Location = New System.Drawing.Point(12, 76)
         Me.dgUsers.Name = "dgUsers"
-        Me.dgUsers.Size = New System.Drawing.Size(660, 470)
+        Me.dgUsers.Size = New System.Drawing.Size(660, 434)
         Me.dgUsers.TabIndex = 1
         '
         'UserNameDataGridViewTextBoxColumn1
@@ -813,7 +1072,7 @@ Partial Class UXFrmTestController
         '
         'btnUpdateAgents
         '
-        Me.btnUpdateAgents.Location = New System.Drawing.Point(680, 40)
+        Me.btnUpdateAgents.Location = New System.Drawing.Point(680, 76)
         Me.btnUpdateAgents.Name = "btnUpdateAgents"
         Me.btnUpdateAgents.Size = New System.Drawing.Size(98, 23)
         Me.btnUpdateAgents.TabIndex = 2
@@ -843,10 +1102,20 @@ Partial Class UXFrmTestController
         Me.TabControl1.ResumeLayout(False)
         Me.TPTestAssemblies.ResumeLayout(False)
         Me.TPTestAssemblies.PerformLayout()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox4.PerformLayout()
         Me.TPWorkflow.ResumeLayout(False)
         Me.TPWorkflow.PerformLayout()
+        Me.Workflows.ResumeLayout(False)
+        Me.Workflows.PerformLayout()
         Me.TPTest.ResumeLayout(False)
         Me.TPTest.PerformLayout()
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox5.PerformLayout()
+        Me.GroupBox6.ResumeLayout(False)
+        Me.GroupBox6.PerformLayout()
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox7.PerformLayout()
         CType(Me.dgSessions, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MSP_EXT_NEW_AGENTBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ALTATO_Test_FrameworkDataSet, System.ComponentModel.ISupportInitialize).EndInit()
@@ -857,6 +1126,8 @@ Partial Class UXFrmTestController
         CType(Me.MSP_EXT_NEW_GetAllAgentTestsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TPAgentConfig.ResumeLayout(False)
         Me.TPAgentConfig.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
         CType(Me.dgUsers, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MSP_EXT_NEW_AGENTBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -106,16 +106,18 @@ Public Class ControllerTabTests
         PickCommand(cmds(2))
         list.SelectedIndex = 2
         Ctl(Of Button)("btnUp").PerformClick()
+        list.SelectedIndex = 1
+        Ctl(Of Button)("btnDeleteCmd").PerformClick()
         list.SelectedIndex = 0
         Ctl(Of Button)("btnDown").PerformClick()
-        list.SelectedIndex = 2
-        Ctl(Of Button)("btnDeleteCmd").PerformClick()
-        Assert.That(Texts(list.Items), Iz.EqualTo(New String() {"Method6", "Method4"}))
+        Assert.That(Texts(list.Items), Iz.EqualTo(New String() {"Method5", "Method4"}))
         AddWorkflow("Nightly")
+        ' The list is emptied while a command is selected; with nothing left to select, Delete is off.
+        Assert.That(Ctl(Of Button)("btnDeleteCmd").Enabled, Iz.False)
         PickCommand(cmds(0))
         AddWorkflow("Smoke")
         Click(frm, "menuSaveChanges")
-        Assert.That(Column("select CommandName from MSP_EXT_NEW_WORKFLOWCOMMAND where Name = 'Nightly' order by ID"), Iz.EqualTo(New Object() {"Method6", "Method4"}))
+        Assert.That(Column("select CommandName from MSP_EXT_NEW_WORKFLOWCOMMAND where Name = 'Nightly' order by ID"), Iz.EqualTo(New Object() {"Method5", "Method4"}))
         Assert.That(Column("select ClassName from MSP_EXT_NEW_WORKFLOW where Name = 'Smoke'"), Iz.EqualTo(New Object() {"ProjectServerTests.ProjectServer2003ProjPro"}))
 
         ' Nightly is deleted, then Smoke is edited before saving: the deleted row is passed over.
