@@ -205,9 +205,11 @@ Partial Public Class UXFrmTestController
 
         Dim workflowFound As Boolean = False
         For Each workflowRow In Me.ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_WORKFLOW.Rows
-            If workflowRow.RowState <> DataRowState.Deleted AndAlso workflowRow("Name") = Me.txtWorkflowName.Text Then
-                workflowFound = True
-                Exit For
+            If workflowRow.RowState <> DataRowState.Deleted Then
+                If workflowRow("Name") = Me.txtWorkflowName.Text Then
+                    workflowFound = True
+                    Exit For
+                End If
             End If
         Next
 

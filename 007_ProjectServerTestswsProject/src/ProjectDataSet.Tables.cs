@@ -64,11 +64,6 @@ namespace ProjectServerTests.wsProject {
             }
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public DependencyRow NewDependencyRow() {
-                return ((DependencyRow)(this.NewRow()));
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override global::System.Data.DataRow NewRowFromBuilder(global::System.Data.DataRowBuilder builder) {
                 return new DependencyRow(builder);
             }
@@ -108,11 +103,6 @@ namespace ProjectServerTests.wsProject {
                 if ((this.DependencyRowDeleting != null)) {
                     this.DependencyRowDeleting(this, new DependencyRowChangeEvent(((DependencyRow)(e.Row)), e.Action));
                 }
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public void RemoveDependencyRow(DependencyRow row) {
-                this.Rows.Remove(row);
             }
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
@@ -324,11 +314,6 @@ namespace ProjectServerTests.wsProject {
             public event ProjectCustomFieldsRowChangeEventHandler ProjectCustomFieldsRowDeleted;
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public void AddProjectCustomFieldsRow(ProjectCustomFieldsRow row) {
-                this.Rows.Add(row);
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             public virtual global::System.Collections.IEnumerator GetEnumerator() {
                 return this.Rows.GetEnumerator();
             }
@@ -398,11 +383,6 @@ namespace ProjectServerTests.wsProject {
             }
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public ProjectCustomFieldsRow NewProjectCustomFieldsRow() {
-                return ((ProjectCustomFieldsRow)(this.NewRow()));
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override global::System.Data.DataRow NewRowFromBuilder(global::System.Data.DataRowBuilder builder) {
                 return new ProjectCustomFieldsRow(builder);
             }
@@ -442,11 +422,6 @@ namespace ProjectServerTests.wsProject {
                 if ((this.ProjectCustomFieldsRowDeleting != null)) {
                     this.ProjectCustomFieldsRowDeleting(this, new ProjectCustomFieldsRowChangeEvent(((ProjectCustomFieldsRow)(e.Row)), e.Action));
                 }
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public void RemoveProjectCustomFieldsRow(ProjectCustomFieldsRow row) {
-                this.Rows.Remove(row);
             }
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
@@ -667,11 +642,6 @@ namespace ProjectServerTests.wsProject {
             public event TaskCustomFieldsRowChangeEventHandler TaskCustomFieldsRowDeleted;
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public void AddTaskCustomFieldsRow(TaskCustomFieldsRow row) {
-                this.Rows.Add(row);
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             public virtual global::System.Collections.IEnumerator GetEnumerator() {
                 return this.Rows.GetEnumerator();
             }
@@ -745,11 +715,6 @@ namespace ProjectServerTests.wsProject {
             }
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public TaskCustomFieldsRow NewTaskCustomFieldsRow() {
-                return ((TaskCustomFieldsRow)(this.NewRow()));
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override global::System.Data.DataRow NewRowFromBuilder(global::System.Data.DataRowBuilder builder) {
                 return new TaskCustomFieldsRow(builder);
             }
@@ -789,11 +754,6 @@ namespace ProjectServerTests.wsProject {
                 if ((this.TaskCustomFieldsRowDeleting != null)) {
                     this.TaskCustomFieldsRowDeleting(this, new TaskCustomFieldsRowChangeEvent(((TaskCustomFieldsRow)(e.Row)), e.Action));
                 }
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public void RemoveTaskCustomFieldsRow(TaskCustomFieldsRow row) {
-                this.Rows.Remove(row);
             }
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
@@ -1014,11 +974,6 @@ namespace ProjectServerTests.wsProject {
             public event ProjectResourceCustomFieldsRowChangeEventHandler ProjectResourceCustomFieldsRowDeleted;
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public void AddProjectResourceCustomFieldsRow(ProjectResourceCustomFieldsRow row) {
-                this.Rows.Add(row);
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             public virtual global::System.Collections.IEnumerator GetEnumerator() {
                 return this.Rows.GetEnumerator();
             }
@@ -1092,11 +1047,6 @@ namespace ProjectServerTests.wsProject {
             }
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public ProjectResourceCustomFieldsRow NewProjectResourceCustomFieldsRow() {
-                return ((ProjectResourceCustomFieldsRow)(this.NewRow()));
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override global::System.Data.DataRow NewRowFromBuilder(global::System.Data.DataRowBuilder builder) {
                 return new ProjectResourceCustomFieldsRow(builder);
             }
@@ -1136,11 +1086,6 @@ namespace ProjectServerTests.wsProject {
                 if ((this.ProjectResourceCustomFieldsRowDeleting != null)) {
                     this.ProjectResourceCustomFieldsRowDeleting(this, new ProjectResourceCustomFieldsRowChangeEvent(((ProjectResourceCustomFieldsRow)(e.Row)), e.Action));
                 }
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public void RemoveProjectResourceCustomFieldsRow(ProjectResourceCustomFieldsRow row) {
-                this.Rows.Remove(row);
             }
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
@@ -1361,11 +1306,6 @@ namespace ProjectServerTests.wsProject {
             public event AssignmentCustomFieldsRowChangeEventHandler AssignmentCustomFieldsRowDeleted;
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public void AddAssignmentCustomFieldsRow(AssignmentCustomFieldsRow row) {
-                this.Rows.Add(row);
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             public virtual global::System.Collections.IEnumerator GetEnumerator() {
                 return this.Rows.GetEnumerator();
             }
@@ -1439,11 +1379,6 @@ namespace ProjectServerTests.wsProject {
             }
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public AssignmentCustomFieldsRow NewAssignmentCustomFieldsRow() {
-                return ((AssignmentCustomFieldsRow)(this.NewRow()));
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             protected override global::System.Data.DataRow NewRowFromBuilder(global::System.Data.DataRowBuilder builder) {
                 return new AssignmentCustomFieldsRow(builder);
             }
@@ -1483,11 +1418,6 @@ namespace ProjectServerTests.wsProject {
                 if ((this.AssignmentCustomFieldsRowDeleting != null)) {
                     this.AssignmentCustomFieldsRowDeleting(this, new AssignmentCustomFieldsRowChangeEvent(((AssignmentCustomFieldsRow)(e.Row)), e.Action));
                 }
-            }
-            
-            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
-            public void RemoveAssignmentCustomFieldsRow(AssignmentCustomFieldsRow row) {
-                this.Rows.Remove(row);
             }
             
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]

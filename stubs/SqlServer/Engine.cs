@@ -4,10 +4,9 @@
 // columns compare without case, as under SQL Server's default collation. Stored procedures are kept
 // in the table __procs (name, parameters, T-SQL body) and run statement by statement.
 // Subset: GO batches; CREATE TABLE (IDENTITY, NOT NULL, PRIMARY KEY, DEFAULT, CONSTRAINT ... PRIMARY
-// KEY/UNIQUE); CREATE/ALTER/DROP PROCEDURE with parameters and defaults; SELECT [TOP n] / INSERT /
-// UPDATE / DELETE / TRUNCATE; EXEC name args (by position or @name = value); DECLARE / SET @var;
-// RETURN; SET options, BEGIN/END and USE as no-ops; SCOPE_IDENTITY(), @@IDENTITY, @@ROWCOUNT,
-// GETDATE(), NEWID(), ISNULL, LEN, N'...' literals, [bracketed] names and dbo. prefixes.
+// KEY/UNIQUE); CREATE PROCEDURE with parameters and defaults; SELECT / INSERT / UPDATE / DELETE;
+// EXEC name args (by position or @name = value); SET @var; SET options, BEGIN/END and USE as no-ops;
+// GETDATE(), ISNULL, N'...' literals, [bracketed] names and dbo. prefixes.
 using System.Globalization;
 using System.Text;
 using System.Text.RegularExpressions;
@@ -15,7 +14,7 @@ using Microsoft.Data.Sqlite;
 
 namespace SqlServerStandIn;
 
-enum ColType { Int1, Int2, Int4, Int8, Bit, Float, DateTime, Guid, NVarChar, NVarCharMax, VarBinary, VarBinaryMax }
+enum ColType { Int1, Int2, Int4, Int8, Bit, Float, DateTime, Guid, NVarChar, NVarCharMax }
 
 class ResultSet { public List<string> Names = new(); public List<ColType> Types = new(); public List<object[]> Rows = new(); }
 
@@ -127,7 +126,6 @@ class Engine
     {
         try
         {
-            int status = 0;
             if (proc.Equals("sp_executesql", OIC))
             {
                 if (args.Count == 0 || args[0].Value is not string stmt) throw new SqlError("Procedure expects parameter '@statement' of type 'ntext/nchar/nvarchar'.", 214);
@@ -135,8 +133,8 @@ class Engine
                 foreach (var a in args.Skip(2)) v[a.Name ?? throw new SqlError("sp_executesql takes its values by name.")] = a.Value;
                 Run(stmt, v, t, 1);
             }
-            else status = Call(proc, args, t, 1);
-            t.ReturnStatus(status);
+            else Call(proc, args, t, 1);
+            t.ReturnStatus(0);
             t.Done(0xFE, 0, 0, 0);
         }
         catch (Exception e) { Fail(e, t, 0xFE, proc); }
@@ -173,12 +171,11 @@ class Engine
     {
         var s = Lex(sql);
         if (s.Count == 0) return;
-        if ((s[0].Is("CREATE") || s[0].Is("ALTER")) && s.Count > 1 && (s[1].Is("PROC") || s[1].Is("PROCEDURE"))) { DefineProc(s, sql); return; }
+        if (s[0].Is("CREATE") && s.Count > 1 && (s[1].Is("PROC") || s[1].Is("PROCEDURE"))) { DefineProc(s, sql); return; }
         Statements(Split(s), v, t, depth);
     }
 
-    /// <summary>Runs statements; returns the status of a RETURN, or null.</summary>
-    int? Statements(List<List<Tok>> list, Vars v, Tokens t, int depth)
+    void Statements(List<List<Tok>> list, Vars v, Tokens t, int depth)
     {
         foreach (var s0 in list)
         {
@@ -194,23 +191,8 @@ class Engine
                         v[s[1].T] = Coerce(Scalar(s.GetRange(3, s.Count - 3), v), v.Types.GetValueOrDefault(s[1].T));
                     }
                     continue;                                               // SET NOCOUNT and other options
-                case "DECLARE":
-                    foreach (var d in Commas(s, 1))
-                    {
-                        int j = 1;
-                        if (d[j].Is("AS")) j++;
-                        string type = d[j++].T.ToLowerInvariant();
-                        if (j < d.Count && d[j].Is("(")) j = SkipGroup(d, j);
-                        v.Types[d[0].T] = type;
-                        v[d[0].T] = j < d.Count && d[j].Is("=") ? Coerce(Scalar(d.GetRange(j + 1, d.Count - j - 1), v), type) : null;
-                    }
-                    continue;
-                case "RETURN":
-                    return s.Count > 1 ? Convert.ToInt32(Scalar(s.GetRange(1, s.Count - 1), v), Inv) : 0;
                 case "EXEC": case "EXECUTE": Exec(s, v, t, depth); continue;
-                case "CREATE": case "ALTER": case "DROP": Ddl(s); continue;
-                case "TRUNCATE":
-                    s = new List<Tok> { new(K.Word, "DELETE", 0), new(K.Word, "FROM", 0) }.Concat(s.Skip(2)).ToList(); kw = "DELETE"; break;
+                case "CREATE": Ddl(s); continue;
                 case "SELECT": case "INSERT": case "UPDATE": case "DELETE": case "WITH": break;
                 default: throw new SqlError($"The SQL Server stand-in does not run '{kw}' statements.", 156);
             }
@@ -230,13 +212,11 @@ class Engine
                 t.Done(done, 0x10, (ushort)(kw == "INSERT" ? 0xC3 : kw == "DELETE" ? 0xC4 : 0xC5), n);
             }
         }
-        return null;
     }
 
     void Exec(List<Tok> s, Vars v, Tokens t, int depth)
     {
-        int i = 1; string retVar = null;
-        if (s.Count > 2 && s[1].K == K.Param && s[2].Is("=")) { retVar = s[1].T; i = 3; }
+        int i = 1;
         string name = ReadName(s, ref i);
         var args = new List<(string, object)>();
         foreach (var a0 in Commas(s, i))
@@ -247,11 +227,10 @@ class Engine
             if (a.Count > 2 && a[0].K == K.Param && a[1].Is("=")) { pn = a[0].T; a = a.GetRange(2, a.Count - 2); }
             args.Add((pn, Scalar(a, v)));
         }
-        int status = Call(name, args, t, depth + 1);
-        if (retVar != null) v[retVar] = (long)status;
+        Call(name, args, t, depth + 1);
     }
 
-    int Call(string name, List<(string Name, object Value)> args, Tokens t, int depth)
+    void Call(string name, List<(string Name, object Value)> args, Tokens t, int depth)
     {
         if (depth > 32) throw new SqlError("Maximum stored procedure nesting level exceeded (limit 32).", 217);
         int i = 0; var pn = ReadName(Lex(name), ref i);
@@ -273,7 +252,7 @@ class Engine
             v.Types[prm.Name] = prm.Type;
             v[prm.Name] = Coerce(Scalar(Lex(prm.Default), v), prm.Type);
         }
-        return Statements(p.Body, v, t, depth) ?? 0;
+        Statements(p.Body, v, t, depth);
     }
 
     Proc GetProc(string name)
@@ -321,7 +300,7 @@ class Engine
         if (i >= s.Count) throw new SqlError($"Incorrect syntax in procedure '{name}': AS expected.", 102);
         string body = i + 1 < s.Count ? src.Substring(s[i + 1].Pos) : "";
         Split(Lex(body));                                                   // fails early on a bad body
-        if (s[0].Is("CREATE") && GetProc(name) != null) throw new SqlError($"There is already an object named '{name}' in the database.", 2714);
+        if (GetProc(name) != null) throw new SqlError($"There is already an object named '{name}' in the database.", 2714);
         using var c = conn.CreateCommand();
         c.CommandText = "INSERT OR REPLACE INTO __procs (name, params, body) VALUES (@n, @p, @b)";
         c.Parameters.AddWithValue("@n", name); c.Parameters.AddWithValue("@p", ps.ToString()); c.Parameters.AddWithValue("@b", body);
@@ -333,17 +312,7 @@ class Engine
     {
         if (s.Count < 2) throw new SqlError("Incorrect syntax.", 102);
         string what = s[1].T.ToUpperInvariant();
-        if (s[0].Is("CREATE") && what == "TABLE") { CreateTable(s); return; }
-        if (s[0].Is("DROP") && (what == "PROC" || what == "PROCEDURE"))
-        {
-            int i = 2; var n = ReadName(s, ref i);
-            using var c = conn.CreateCommand();
-            c.CommandText = "DELETE FROM __procs WHERE name = @n"; c.Parameters.AddWithValue("@n", n);
-            if (c.ExecuteNonQuery() == 0) throw new SqlError($"Cannot drop the procedure '{n}', because it does not exist.", 3701);
-            procs.Remove(n);
-            return;
-        }
-        if (s[0].Is("ALTER") && what == "TABLE" && s.Any(x => x.Is("CONSTRAINT"))) return;   // constraints are not kept
+        if (what == "TABLE") { CreateTable(s); return; }
         using var cmd = conn.CreateCommand();
         cmd.CommandText = Translate(s.Where(x => !x.Is("CLUSTERED") && !x.Is("NONCLUSTERED")).ToList());
         cmd.ExecuteNonQuery();
@@ -431,7 +400,7 @@ class Engine
     {
         var cmd = conn.CreateCommand();
         cmd.CommandText = Translate(s);
-        foreach (var n in s.Where(x => x.K == K.Param && !x.T.StartsWith("@@")).Select(x => x.T.ToLowerInvariant()).Distinct())
+        foreach (var n in s.Where(x => x.K == K.Param).Select(x => x.T.ToLowerInvariant()).Distinct())
             cmd.Parameters.AddWithValue(n, Get(v, n) ?? DBNull.Value);
         return cmd;
     }
@@ -442,7 +411,7 @@ class Engine
     object Scalar(List<Tok> e, Vars v)
     {
         if (e.Count == 0) return null;
-        if (e.Count == 1 && e[0].K == K.Param && !e[0].T.StartsWith("@@")) return Get(v, e[0].T);
+        if (e.Count == 1 && e[0].K == K.Param) return Get(v, e[0].T);
         using var cmd = Command(new List<Tok> { new(K.Word, "SELECT", 0) }.Concat(e).ToList(), v);
         var r = cmd.ExecuteScalar();
         return r is DBNull ? null : r;
@@ -468,12 +437,11 @@ class Engine
 
     static ColType TypeOf(string decl, List<object> vs)
     {
-        bool big = vs.Any(x => x is string s && s.Length > 4000 || x is byte[] b && b.Length > 8000);
+        bool big = vs.Any(x => x is string s && s.Length > 4000);
         if (decl is null or "" or "INTEGER" or "REAL" or "TEXT" or "BLOB" && vs.Count > 0)  // no declared type: from the values
         {
             if (vs.All(x => x is long)) return vs.All(x => (long)x is >= int.MinValue and <= int.MaxValue) ? ColType.Int4 : ColType.Int8;
             if (vs.All(x => x is long || x is double)) return ColType.Float;
-            if (vs.All(x => x is byte[])) return big ? ColType.VarBinaryMax : ColType.VarBinary;
             return big ? ColType.NVarCharMax : ColType.NVarChar;
         }
         var d = (decl ?? "").ToLowerInvariant();
@@ -488,7 +456,6 @@ class Engine
             case "float": case "real": case "double": case "decimal": case "numeric": case "money": case "smallmoney": return ColType.Float;
             case "datetime": case "smalldatetime": case "date": case "datetime2": return ColType.DateTime;
             case "uniqueidentifier": return ColType.Guid;
-            case "binary": case "varbinary": case "image": case "blob": return big ? ColType.VarBinaryMax : ColType.VarBinary;
             default: return big ? ColType.NVarCharMax : ColType.NVarChar;
         }
     }
@@ -505,9 +472,8 @@ class Engine
                 case ColType.Bit: return (long)Coerce(x, "bit") != 0;
                 case ColType.Float: return x is string fs ? double.Parse(fs, Inv) : Convert.ToDouble(x, Inv);
                 case ColType.DateTime: return DateTime.Parse((string)x, Inv);
-                case ColType.Guid: return x is byte[] g ? new Guid(g) : Guid.Parse((string)x);
-                case ColType.VarBinary: case ColType.VarBinaryMax: return x as byte[] ?? Encoding.UTF8.GetBytes(Convert.ToString(x, Inv));
-                default: return x is double dd ? dd.ToString("R", Inv) : x is byte[] bb ? Convert.ToHexString(bb) : Convert.ToString(x, Inv);
+                case ColType.Guid: return Guid.Parse((string)x);
+                default: return x is double dd ? dd.ToString("R", Inv) : Convert.ToString(x, Inv);
             }
         }
         catch (Exception e) when (e is FormatException or InvalidCastException or OverflowException or SqlError)
@@ -542,10 +508,10 @@ class Engine
                 case "datetime": case "smalldatetime": case "date": case "datetime2":
                     return DateText(DateTime.Parse((string)x, Inv));
                 case "uniqueidentifier":
-                    return x is byte[] g ? new Guid(g).ToString() : Guid.Parse((string)x).ToString();
+                    return Guid.Parse((string)x).ToString();
                 default:
                     if (!type.Contains("char") && !type.Contains("text")) return x;
-                    return x is double dd ? dd.ToString("R", Inv) : x is byte[] ? x : Convert.ToString(x, Inv);
+                    return x is double dd ? dd.ToString("R", Inv) : Convert.ToString(x, Inv);
             }
         }
         catch (Exception e) when (e is FormatException or InvalidCastException or OverflowException)
@@ -621,8 +587,8 @@ class Engine
                 else if (u == "END" && cases > 0) cases--;
                 else starts = u switch
                 {
-                    "INSERT" or "UPDATE" or "DELETE" or "EXEC" or "EXECUTE" or "DECLARE" or "RETURN" or "BEGIN" or "END" or "COMMIT"
-                        or "ROLLBACK" or "CREATE" or "DROP" or "ALTER" or "TRUNCATE" or "USE" or "PRINT" or "IF" or "WHILE" => true,
+                    "INSERT" or "UPDATE" or "DELETE" or "EXEC" or "EXECUTE" or "BEGIN" or "END" or "COMMIT"
+                        or "ROLLBACK" or "CREATE" or "USE" or "PRINT" or "IF" or "WHILE" => true,
                     "SELECT" => !(kind == "INSERT" && !seenValues) && !(prev != null && (prev.Is("UNION") || prev.Is("ALL") || prev.Is("EXCEPT") || prev.Is("INTERSECT"))),
                     "SET" => !(kind == "UPDATE" && !seenSet),
                     _ => false,
@@ -672,41 +638,26 @@ class Engine
     }
 
     const string Now = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')";
-    const string NewId = "lower(hex(randomblob(4))||'-'||hex(randomblob(2))||'-'||hex(randomblob(2))||'-'||hex(randomblob(2))||'-'||hex(randomblob(6)))";
 
     /// <summary>T-SQL tokens to SQLite text.</summary>
     static string Translate(List<Tok> s)
     {
-        var o = new StringBuilder(); string limit = null;
+        var o = new StringBuilder();
         for (int i = 0; i < s.Count; i++)
         {
             var k = s[i];
             Tok Next(int n) => i + n < s.Count ? s[i + n] : new Tok(K.Sym, "", 0);
             if (k.K is K.Word or K.Ident && k.T.Equals("dbo", OIC) && Next(1).Is(".")) { i++; continue; }
-            if (k.Is("TOP") && i > 0 && (s[i - 1].Is("SELECT") || s[i - 1].Is("DISTINCT")))
-            {
-                if (Next(1).Is("(")) { limit = Next(2).Sql; i += 3; } else { limit = Next(1).Sql; i++; }
-                continue;
-            }
-            if (k.Is("WITH") && Next(1).Is("(") && (Next(2).Is("NOLOCK") || Next(2).Is("ROWLOCK") || Next(2).Is("UPDLOCK") || Next(2).Is("READUNCOMMITTED")))
-            {
-                i = SkipGroup(s, i + 1) - 1; continue;
-            }
             string w = null;
             if (k.K == K.Word && Next(1).Is("("))
             {
                 string f = k.T.ToUpperInvariant();
-                string empty = f switch { "GETDATE" or "SYSDATETIME" => Now, "GETUTCDATE" => "strftime('%Y-%m-%d %H:%M:%f','now')", "SCOPE_IDENTITY" => "last_insert_rowid()", "NEWID" => NewId, _ => null };
-                if (empty != null && Next(2).Is(")")) { w = empty; i += 2; }
+                if ((f == "GETDATE" || f == "SYSDATETIME") && Next(2).Is(")")) { w = Now; i += 2; }
                 else if (f == "ISNULL") w = "IFNULL";
-                else if (f == "LEN") w = "LENGTH";
             }
-            else if (k.K == K.Param && k.T.StartsWith("@@"))
-                w = k.T.ToUpperInvariant() switch { "@@IDENTITY" => "last_insert_rowid()", "@@ROWCOUNT" => "changes()", "@@ERROR" or "@@TRANCOUNT" => "0", _ => throw new SqlError($"The SQL Server stand-in does not know {k.T}.") };
             else if (k.Is("+") && ((i > 0 && s[i - 1].K == K.Str) || Next(1).K == K.Str)) w = "||";
             o.Append(w ?? k.Sql).Append(' ');
         }
-        if (limit != null) o.Append("LIMIT ").Append(limit);
         return o.ToString();
     }
 }

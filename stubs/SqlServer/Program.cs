@@ -1,13 +1,12 @@
 // Stand-in for SQL Server, for machines where the real one cannot be had: a small TDS server on
 // 127.0.0.1 that speaks enough of the protocol for Mono's System.Data.SqlClient (PRELOGIN without
 // encryption, LOGIN7 with a SQL login or Integrated Security, SQL batches, RPC: sp_executesql and
-// stored procedures by name, transactions) and runs the SQL on SQLite (Microsoft.Data.Sqlite).
+// stored procedures by name) and runs the SQL on SQLite (Microsoft.Data.Sqlite).
 // Each database (Initial Catalog) is built on first use from <scripts>/<Initial Catalog>.sql, a
 // T-SQL subset (see Engine.cs), and kept in <data>/<Initial Catalog>.db.
 // Usage: dotnet SqlServer.dll [--port 1433] [--data DIR] [--scripts DIR]
 using System.Net;
 using System.Net.Sockets;
-using System.Numerics;
 using System.Text;
 
 namespace SqlServerStandIn;
@@ -63,59 +62,26 @@ class Reader
     public byte[] Bytes(int n) { var v = B.AsSpan(P, n).ToArray(); P += n; return v; }
     public string Ucs(int chars) { var v = Encoding.Unicode.GetString(B, P, chars * 2); P += chars * 2; return v; }
 
-    /// <summary>Reads TYPE_INFO and value of an RPC parameter; returns long, double, string, byte[] or null.
-    /// Dates and GUIDs come back as the text the stand-in stores.</summary>
+    /// <summary>Reads TYPE_INFO and value of an RPC parameter, of the types that the project's callers
+    /// send; returns long, string or null. Dates and GUIDs come back as the text the stand-in stores.</summary>
     public object TypedValue()
     {
         byte t = U8();
         switch (t)
         {
-            case 0x1F: return null;                                        // NULLTYPE
-            case 0x30: return (long)U8();                                  // TINYINT
-            case 0x32: return (long)(U8() != 0 ? 1 : 0);                   // BIT
-            case 0x34: return (long)(short)U16();                          // SMALLINT
-            case 0x38: return (long)I32();                                 // INT
-            case 0x7F: return I64();                                       // BIGINT
-            case 0x3B: { var v = BitConverter.ToSingle(B, P); P += 4; return (double)v; }
-            case 0x3E: return BitConverter.Int64BitsToDouble(I64());
-            case 0x3D: return Fixed(0x6F, 8);
-            case 0x3A: return Fixed(0x6F, 4);
-            case 0x26: case 0x68: case 0x6D: case 0x6F: case 0x24: case 0x6E:
+            case 0x26: case 0x68: case 0x6F: case 0x24:                     // INTN, BITN, DATETIMN, GUID
                 { U8(); int n = U8(); return n == 0 ? null : Fixed(t, n); }
-            case 0x6A: case 0x6C:                                           // DECIMALN / NUMERICN
+            case 0xE7:                                                      // NVARCHAR
                 {
-                    U8(); U8(); int scale = U8(); int n = U8(); if (n == 0) return null;
-                    bool pos = U8() == 1; var mag = new BigInteger(Bytes(n - 1), isUnsigned: true);
-                    double d = (double)mag / Math.Pow(10, scale); return pos ? d : -d;
-                }
-            case 0x28: { int n = U8(); return n == 0 ? null : Engine.DateText(Date3()); }
-            case 0x2A:                                                      // DATETIME2
-                {
-                    int scale = U8(); int n = U8(); if (n == 0) return null;
-                    long time = 0; for (int i = 0; i < n - 3; i++) time |= (long)U8() << (8 * i);
-                    var date = Date3(); return Engine.DateText(date.AddTicks(time * (long)Math.Pow(10, 7 - scale)));
-                }
-            case 0xE7: case 0xEF: case 0xA7: case 0xAF: case 0xA5: case 0xAD:
-                {
-                    int max = U16(); bool chars = t != 0xA5 && t != 0xAD; if (chars) P += 5;
+                    int max = U16(); P += 5;
                     byte[] data;
                     if (max == 0xFFFF) data = Plp();
                     else { int n = U16(); data = n == 0xFFFF ? null : Bytes(n); }
-                    if (data == null) return null;
-                    if (!chars) return data;
-                    return t == 0xE7 || t == 0xEF ? Encoding.Unicode.GetString(data) : Encoding.Latin1.GetString(data);
-                }
-            case 0x63: case 0x23: case 0x22:                                // NTEXT / TEXT / IMAGE
-                {
-                    I32(); if (t != 0x22) P += 5;
-                    int n = I32(); if (n == -1) return null; var data = Bytes(n);
-                    return t == 0x63 ? Encoding.Unicode.GetString(data) : t == 0x23 ? Encoding.Latin1.GetString(data) : data;
+                    return data == null ? null : Encoding.Unicode.GetString(data);
                 }
             default: throw new SqlError($"The SQL Server stand-in does not take parameters of TDS type 0x{t:X2}.");
         }
     }
-
-    DateTime Date3() { int d = B[P] | B[P + 1] << 8 | B[P + 2] << 16; P += 3; return new DateTime(1, 1, 1).AddDays(d); }
 
     byte[] Plp()
     {
@@ -131,8 +97,6 @@ class Reader
         {
             case 0x26: return n == 1 ? (long)U8() : n == 2 ? (long)(short)U16() : n == 4 ? (long)I32() : I64();
             case 0x68: return (long)(U8() != 0 ? 1 : 0);
-            case 0x6D: if (n == 4) { var f = BitConverter.ToSingle(B, P); P += 4; return (double)f; } return BitConverter.Int64BitsToDouble(I64());
-            case 0x6E: return n == 4 ? I32() / 10000.0 : (((long)I32() << 32) | (uint)I32()) / 10000.0;
             case 0x24: return new Guid(Bytes(16)).ToString();
             case 0x6F:
                 if (n == 4) { int days = U16(), mins = U16(); return Engine.DateText(new DateTime(1900, 1, 1).AddDays(days).AddMinutes(mins)); }
@@ -213,8 +177,6 @@ class Tokens
                 case ColType.Guid: w.Write((byte)0x24); w.Write((byte)16); break;
                 case ColType.NVarChar: case ColType.NVarCharMax:
                     w.Write((byte)0xE7); w.Write(t == ColType.NVarChar ? (ushort)8000 : (ushort)0xFFFF); w.Write(Collation); break;
-                case ColType.VarBinary: case ColType.VarBinaryMax:
-                    w.Write((byte)0xA5); w.Write(t == ColType.VarBinary ? (ushort)8000 : (ushort)0xFFFF); break;
             }
             BVarchar(rs.Names[i]);
         }
@@ -247,14 +209,14 @@ class Tokens
                 if (ticks >= 300L * 86400) { days++; ticks = 0; }
                 w.Write((byte)8); w.Write(days); w.Write((uint)ticks);
                 break;
-            case ColType.NVarChar: case ColType.VarBinary:
+            case ColType.NVarChar:
                 if (v == null) { w.Write((ushort)0xFFFF); break; }
-                { var b = v as byte[] ?? Encoding.Unicode.GetBytes((string)v); w.Write((ushort)b.Length); w.Write(b); }
+                { var b = Encoding.Unicode.GetBytes((string)v); w.Write((ushort)b.Length); w.Write(b); }
                 break;
-            case ColType.NVarCharMax: case ColType.VarBinaryMax:
+            case ColType.NVarCharMax:
                 if (v == null) { w.Write(ulong.MaxValue); break; }
                 {
-                    var b = v as byte[] ?? Encoding.Unicode.GetBytes((string)v); w.Write((ulong)b.Length);
+                    var b = Encoding.Unicode.GetBytes((string)v); w.Write((ulong)b.Length);
                     if (b.Length > 0) { w.Write(b.Length); w.Write(b); }
                     w.Write(0);
                 }
@@ -270,7 +232,6 @@ class Session
     readonly NetworkStream ns;
     Db db;
     byte packetId;
-    long transaction;
 
     public Session(TcpClient c) { client = c; c.NoDelay = true; ns = c.GetStream(); }
 
@@ -291,7 +252,6 @@ class Session
                     case 0x06: t.Done(0xFD, 0x20, 0, 0); break;               // attention
                     case 0x01: lock (db) db.Engine.Batch(Encoding.Unicode.GetString(data, Headers(data), data.Length - Headers(data)), t); break;
                     case 0x03: lock (db) Rpc(data, t); break;
-                    case 0x0E: lock (db) Tm(data, t); break;
                     default: t.Error(50000, 16, $"The SQL Server stand-in does not take TDS messages of type {type}."); t.Done(0xFD, 2, 0, 0); break;
                 }
                 Send(t.ToArray());
@@ -396,24 +356,5 @@ class Session
             db.Engine.Rpc(proc, args, t);
             if (r.More) r.U8();                                                 // batch separator
         }
-    }
-
-    void Tm(byte[] data, Tokens t)
-    {
-        var r = new Reader(data, Headers(data));
-        int request = r.U16();
-        try
-        {
-            var old = BitConverter.GetBytes(transaction);
-            switch (request)
-            {
-                case 5: db.Engine.Raw("BEGIN"); transaction = DateTime.UtcNow.Ticks; t.EnvChangeBytes(8, BitConverter.GetBytes(transaction), new byte[0]); break;
-                case 7: db.Engine.Raw("COMMIT"); t.EnvChangeBytes(9, new byte[0], old); transaction = 0; break;
-                case 8: db.Engine.Raw("ROLLBACK"); t.EnvChangeBytes(10, new byte[0], old); transaction = 0; break;
-                default: break;                                                // e.g. DTC address: nothing
-            }
-            t.Done(0xFD, 0, 0, 0);
-        }
-        catch (Exception e) { t.Error(50000, 16, e.Message); t.Done(0xFD, 2, 0, 0); }
     }
 }

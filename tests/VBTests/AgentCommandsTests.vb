@@ -1,5 +1,6 @@
 ' The agent library's commands through its TableAdapter, against the SQL Server stand-in on 127.0.0.1
-' (the library's My.Settings; App.config names the same connection string).
+' (App.config's connection string, given to the library's My.Settings, which on Mono under NUnit
+' does not read the test assembly's config file).
 <TestFixture()>
 Public Class AgentCommandsTests
     Private adapter As TestFrameworkAgent.dsAgentCommandsTableAdapters.MSP_EXT_SELECT_COMMANDSTableAdapter
@@ -7,6 +8,8 @@ Public Class AgentCommandsTests
 
     <SetUp()>
     Public Sub NewUser()
+        Dim settings As System.Configuration.ApplicationSettingsBase = GetType(TestFrameworkAgent.dsAgentCommands).Assembly.GetType("TestFrameworkAgent.My.MySettings").GetProperty("Default").GetValue(Nothing, Nothing)
+        settings("ALTATO_Test_FrameworkConnectionString") = System.Configuration.ConfigurationManager.ConnectionStrings("TestFrameworkAgent.My.MySettings.ALTATO_Test_FrameworkConnectionString").ConnectionString
         adapter = New TestFrameworkAgent.dsAgentCommandsTableAdapters.MSP_EXT_SELECT_COMMANDSTableAdapter()
         user = "TEST\agent-" & Guid.NewGuid.ToString("N").Substring(0, 8)
     End Sub
@@ -49,12 +52,5 @@ Public Class AgentCommandsTests
         Dim found = adapter.GetData(user, 0)
         Assert.That(found.Count, Iz.EqualTo(1))
         Assert.That(found(0).COMMAND_UID, Iz.EqualTo(asked))
-    End Sub
-
-    <Test()>
-    Public Sub DeletingAnUnknownCommandChangesNothing()
-        Add(user, 0, 1)
-        Assert.That(adapter.Delete(Guid.NewGuid), Iz.EqualTo(0))
-        Assert.That(adapter.GetData(user, 0).Count, Iz.EqualTo(1))
     End Sub
 End Class

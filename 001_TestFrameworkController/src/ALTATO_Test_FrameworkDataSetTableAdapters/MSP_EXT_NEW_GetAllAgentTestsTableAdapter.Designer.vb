@@ -133,16 +133,6 @@ Namespace ALTATO_Test_FrameworkDataSetTableAdapters
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
             Return returnValue
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overridable Overloads Function GetData() As ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_GetAllAgentTestsDataTable
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_GetAllAgentTestsDataTable = New ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_GetAllAgentTestsDataTable
-            Me.Adapter.Fill(dataTable)
-            Return dataTable
-        End Function
     End Class
     
 End Namespace

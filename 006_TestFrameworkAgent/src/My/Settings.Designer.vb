@@ -21,7 +21,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=""WW COE Test Framework"";Integrated Security=True")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=sqlhost1.example;Initial Catalog=""WW COE Test Framework"";Integrated Security=True")>  _
         Public ReadOnly Property ALTATO_Test_FrameworkConnectionString() As String
             Get
                 Return CType(Me("ALTATO_Test_FrameworkConnectionString"),String)
