@@ -24,18 +24,23 @@ Public Class SettingsDialog
 
             connstr = xmlNode.Attributes("connectionString").Value
 
-            startIndex = connstr.IndexOf("Data Source=")
-            ' 12 is the length of "Data Source="; a ';' must follow the value or Substring throws
-            ' into the message box.
-            startIndex = startIndex + 12
-            endIndex = connstr.IndexOf(";", startIndex)
-            txtDBServer.Text = connstr.Substring(startIndex, endIndex - startIndex)
+            startIndex = connstr.IndexOf("Data Source=", StringComparison.OrdinalIgnoreCase)
+            If startIndex >= 0 Then
+                ' 12 is the length of "Data Source="; the value runs to the next ';' or the end.
+                startIndex = startIndex + 12
+                endIndex = connstr.IndexOf(";", startIndex)
+                If endIndex < 0 Then endIndex = connstr.Length
+                txtDBServer.Text = connstr.Substring(startIndex, endIndex - startIndex)
+            End If
 
-            startIndex = connstr.IndexOf("Initial Catalog=")
-            ' 16 is the length of "Initial Catalog=".
-            startIndex = startIndex + 16
-            endIndex = connstr.IndexOf(";", startIndex)
-            txtDBName.Text = connstr.Substring(startIndex, endIndex - startIndex)
+            startIndex = connstr.IndexOf("Initial Catalog=", StringComparison.OrdinalIgnoreCase)
+            If startIndex >= 0 Then
+                ' 16 is the length of "Initial Catalog=".
+                startIndex = startIndex + 16
+                endIndex = connstr.IndexOf(";", startIndex)
+                If endIndex < 0 Then endIndex = connstr.Length
+                txtDBName.Text = connstr.Substring(startIndex, endIndex - startIndex)
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -52,13 +57,15 @@ Public Class SettingsDialog
             Dim xmlNode As XmlNode = xmlDoc.SelectSingleNode("configuration/connectionStrings/add")
 
             ' Only these three keys are written; any others in the loaded string are dropped.
-            connstr = "Data Source=" & txtDBServer.Text & ";Initial Catalog=" & txtDBName.Text & ";Integrated Security=True"
-            xmlNode.Attributes("connectionString").Value = connstr
+            Dim newConnstr As String = "Data Source=" & txtDBServer.Text & ";Initial Catalog=" & txtDBName.Text & ";Integrated Security=True"
+            xmlNode.Attributes("connectionString").Value = newConnstr
 
             xmlDoc.Save(configFile)
+            connstr = newConnstr
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Me.DialogResult = DialogResult.None
         End Try
 
     End Sub

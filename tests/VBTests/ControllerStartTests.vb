@@ -91,6 +91,11 @@ Public Class ControllerStartTests
             Assert.That(config.SelectSingleNode("configuration/connectionStrings/add/@connectionString").Value, [Is].EqualTo(entered))
             Assert.That(connStr.Text, [Is].EqualTo(entered))
             Assert.That(Member(Of ToolStripStatusLabel)(frm, "ToolStripStatusLabel1").Text, [Is].EqualTo("Connected to the database successfully."))
+
+            ' The database as the last key, with no ';' after it.
+            config.SelectSingleNode("configuration/connectionStrings/add/@connectionString").Value = "Data Source=127.0.0.1;Initial Catalog=WW COE Test Framework"
+            config.Save(configFile)
+            Assert.That(AnswerSettings("Cancel", "127.0.0.1"), [Is].EqualTo("127.0.0.1|WW COE Test Framework"))
         Finally
             IO.File.WriteAllText(configFile, original)
         End Try
@@ -101,6 +106,9 @@ Public Class ControllerStartTests
         Dim shown As String = Nothing
         Dim t As New Timer() With {.Interval = 200}
         AddHandler t.Tick, Sub()
+                               ' A message that the dialog shows while it loads is closed first.
+                               Dim message As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                               If message IsNot Nothing Then message.Close() : Return
                                For Each f As Form In Application.OpenForms
                                    If TypeOf f Is TestFrameworkController.SettingsDialog Then
                                        t.Dispose()
