@@ -191,6 +191,8 @@ Public Class ControllerTabTests
         Ctl(Of CheckBox)("chkExecuteOnce").Checked = False
         Ctl(Of TextBox)("txtDuration").Text = ""
         Submit()
+        Ctl(Of TextBox)("txtDuration").Text = "1.5"
+        Submit()
         Ctl(Of TextBox)("txtDuration").Text = "5"
         Ctl(Of Button)("btnUnselectAllUsers").PerformClick()
         Submit()
@@ -203,7 +205,7 @@ Public Class ControllerTabTests
         Submit()
 
         Assert.That(messages, Iz.EqualTo(New String() {"Test name is required.", "Workflow name is required.",
-            "Duration is required if Execute Once is not checked.", "At least one test user must be selected.",
+            "Duration is required if Execute Once is not checked.", "Duration must be a whole number.", "At least one test user must be selected.",
             "The initializer parameter value for server must be entered.",
             "The parameter value for customer in PlaceOrder(customer as System.String, quantity as System.Int32, rush as System.Boolean) must be entered."}))
         Assert.That(Row("select count(*) from MSP_EXT_NEW_TEST"), Iz.EqualTo(New Object() {0}))
