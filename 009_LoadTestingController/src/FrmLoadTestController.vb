@@ -45,7 +45,7 @@ Public Class FrmLoadTestController
         End If
 
         ' The order of steps is settings row, then the test log entry, then the counter. Each step
-        ' swallows its own errors, so a later step still runs if an earlier one fails.
+        ' shows and catches its own errors, so a later step still runs if an earlier one fails.
         UpdateTestSettings(Me.TBNumberofTasks.Text, Me.TBTestNumber.Text, Me.TBDBNumber.Text, Me.CBProjectProAction.SelectedItem.ToString, sProjectVersion)
 
         UpdateTestDescriptionAndNotes()
@@ -72,7 +72,7 @@ Public Class FrmLoadTestController
             mobjSQLCommand.CommandType = CommandType.Text
             mobjSQLCommand.Parameters.Clear()
             ' Values go in as text from the text boxes. SQL Server converts them to the column
-            ' types, and text that will not convert fails silently.
+            ' types, and text that will not convert fails with a message.
             mobjSQLCommand.Parameters.AddWithValue("@SizeProjectFile", NoOfTasksOnProject)
             mobjSQLCommand.Parameters.AddWithValue("@TestNumber", TestNumber)
             mobjSQLCommand.Parameters.AddWithValue("@DatabaseNumber", DBNumber)
@@ -82,6 +82,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -112,6 +113,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -139,6 +141,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -166,6 +169,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -192,6 +196,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -218,6 +223,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -344,6 +350,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -367,6 +374,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -393,6 +401,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -493,6 +502,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -519,6 +529,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing
@@ -559,6 +570,7 @@ Public Class FrmLoadTestController
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             oMyDS = Nothing

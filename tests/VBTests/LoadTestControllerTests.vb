@@ -51,6 +51,27 @@ Public Class LoadTestControllerTests
         Box(Of RadioButton)("RBP12").Checked = True
         Box(Of Button)("BtnUpdateForTestRun").PerformClick()
         Assert.That(Row("select VersionOfProjectPro from MSP_EXT_ProjectPro"), Iz.EqualTo(New Object() {"Project12"}))
+
+        ' A number of tasks that will not convert is reported, and the later steps still run.
+        Dim shown As New List(Of String)
+        Using answer As New Timer() With {.Interval = 200}
+            AddHandler answer.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                            If f.GetType().Name = "MessageBoxForm" Then
+                                                shown.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                                                f.Close()
+                                            End If
+                                        Next
+                                    End Sub
+            answer.Start()
+            Box(Of TextBox)("TBNumberofTasks").Text = "many"
+            Box(Of TextBox)("TBConcurrencyNo").Text = "30"
+            Box(Of Button)("BtnUpdateForTestRun").PerformClick()
+        End Using
+        Assert.That(shown.Count, Iz.EqualTo(1))
+        Assert.That(shown(0), Does.Contain("Conversion failed"))
+        Assert.That(Row("select SizeProjectFile from MSP_EXT_ProjectPro"), Iz.EqualTo(New Object() {250}))
+        Assert.That(Row("select StopLoadAt from MSP_EXT_LOADTESTCOUNTER"), Iz.EqualTo(New Object() {30}))
     End Sub
 
     <Test()>
