@@ -35,13 +35,13 @@ Partial Class FrmLoadTestController
         Me.Label3 = New System.Windows.Forms.Label
         Me.CBServiceStatus = New System.Windows.Forms.CheckBox
         Me.BtnUpdateServiceStatus = New System.Windows.Forms.Button
-        Me.CBClearCommandTable = New System.Windows.Forms.Button
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.BtnClearCommandTable = New System.Windows.Forms.Button
+        Me.BtnReplay = New System.Windows.Forms.Button
+        Me.BtnClearForTestNumber = New System.Windows.Forms.Button
         Me.CBIncludeHistory = New System.Windows.Forms.CheckBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.CBSingleUserTest = New System.Windows.Forms.CheckBox
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.BtnForceAdminUsername = New System.Windows.Forms.Button
         Me.BtnAcceptTransactions = New System.Windows.Forms.Button
         Me.TBProjectProFileNameSuffix = New System.Windows.Forms.TextBox
         Me.Label7 = New System.Windows.Forms.Label
@@ -223,32 +223,32 @@ Partial Class FrmLoadTestController
         Me.BtnUpdateServiceStatus.Text = "Update"
         Me.BtnUpdateServiceStatus.UseVisualStyleBackColor = True
         '
-        'CBClearCommandTable
+        'BtnClearCommandTable
         '
-        Me.CBClearCommandTable.Location = New System.Drawing.Point(516, 105)
-        Me.CBClearCommandTable.Name = "CBClearCommandTable"
-        Me.CBClearCommandTable.Size = New System.Drawing.Size(118, 23)
-        Me.CBClearCommandTable.TabIndex = 9
-        Me.CBClearCommandTable.Text = "Clear Command Table"
-        Me.CBClearCommandTable.UseVisualStyleBackColor = True
+        Me.BtnClearCommandTable.Location = New System.Drawing.Point(516, 105)
+        Me.BtnClearCommandTable.Name = "BtnClearCommandTable"
+        Me.BtnClearCommandTable.Size = New System.Drawing.Size(118, 23)
+        Me.BtnClearCommandTable.TabIndex = 9
+        Me.BtnClearCommandTable.Text = "Clear Command Table"
+        Me.BtnClearCommandTable.UseVisualStyleBackColor = True
         '
-        'Button1
+        'BtnReplay
         '
-        Me.Button1.Location = New System.Drawing.Point(392, 105)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(118, 23)
-        Me.Button1.TabIndex = 10
-        Me.Button1.Text = "Replay "
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.BtnReplay.Location = New System.Drawing.Point(392, 105)
+        Me.BtnReplay.Name = "BtnReplay"
+        Me.BtnReplay.Size = New System.Drawing.Size(118, 23)
+        Me.BtnReplay.TabIndex = 10
+        Me.BtnReplay.Text = "Replay "
+        Me.BtnReplay.UseVisualStyleBackColor = True
         '
-        'Button2
+        'BtnClearForTestNumber
         '
-        Me.Button2.Location = New System.Drawing.Point(392, 258)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(242, 23)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "Clear 4 Test Number"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.BtnClearForTestNumber.Location = New System.Drawing.Point(392, 258)
+        Me.BtnClearForTestNumber.Name = "BtnClearForTestNumber"
+        Me.BtnClearForTestNumber.Size = New System.Drawing.Size(242, 23)
+        Me.BtnClearForTestNumber.TabIndex = 2
+        Me.BtnClearForTestNumber.Text = "Clear 4 Test Number"
+        Me.BtnClearForTestNumber.UseVisualStyleBackColor = True
         '
         'CBIncludeHistory
         '
@@ -282,14 +282,14 @@ Partial Class FrmLoadTestController
         Me.CBSingleUserTest.Text = "Single PM Test"
         Me.CBSingleUserTest.UseVisualStyleBackColor = True
         '
-        'Button3
+        'BtnForceAdminUsername
         '
-        Me.Button3.Location = New System.Drawing.Point(392, 143)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(242, 23)
-        Me.Button3.TabIndex = 13
-        Me.Button3.Text = "Force Admin Usernamefor test"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.BtnForceAdminUsername.Location = New System.Drawing.Point(392, 143)
+        Me.BtnForceAdminUsername.Name = "BtnForceAdminUsername"
+        Me.BtnForceAdminUsername.Size = New System.Drawing.Size(242, 23)
+        Me.BtnForceAdminUsername.TabIndex = 13
+        Me.BtnForceAdminUsername.Text = "Force Admin Usernamefor test"
+        Me.BtnForceAdminUsername.UseVisualStyleBackColor = True
         '
         'BtnAcceptTransactions
         '
@@ -415,12 +415,12 @@ Partial Class FrmLoadTestController
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(651, 538)
         Me.Controls.Add(Me.BtnAcceptTransactions)
-        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.BtnForceAdminUsername)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.CBIncludeHistory)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.CBClearCommandTable)
+        Me.Controls.Add(Me.BtnClearForTestNumber)
+        Me.Controls.Add(Me.BtnReplay)
+        Me.Controls.Add(Me.BtnClearCommandTable)
         Me.Controls.Add(Me.GroupBox1)
         Me.Name = "FrmLoadTestController"
         Me.Text = "Test Run Controller"
@@ -440,14 +440,14 @@ Partial Class FrmLoadTestController
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents CBServiceStatus As System.Windows.Forms.CheckBox
     Friend WithEvents BtnUpdateServiceStatus As System.Windows.Forms.Button
-    Friend WithEvents CBClearCommandTable As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents BtnClearCommandTable As System.Windows.Forms.Button
+    Friend WithEvents BtnReplay As System.Windows.Forms.Button
+    Friend WithEvents BtnClearForTestNumber As System.Windows.Forms.Button
     Friend WithEvents CBIncludeHistory As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents TBDBNumber As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents BtnForceAdminUsername As System.Windows.Forms.Button
     Friend WithEvents CBSingleUserTest As System.Windows.Forms.CheckBox
     Friend WithEvents BtnAcceptTransactions As System.Windows.Forms.Button
     Friend WithEvents TBTestDescription As System.Windows.Forms.TextBox

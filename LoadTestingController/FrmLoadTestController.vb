@@ -8,7 +8,7 @@ Imports System
 
 ''' <summary>
 ''' Console form for one load-test run. Every button writes straight to the results database through
-''' the single connection opened in Form1_Load.
+''' the single connection opened in FrmLoadTestController_Load.
 ''' </summary>
 Public Class FrmLoadTestController
 
@@ -233,7 +233,7 @@ Public Class FrmLoadTestController
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmLoadTestController_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The connection is opened once and held for the life of the form. Open is outside any
         ' Try, so a failure here stops the load.
         mobjConnection = GetConnObjForService()
@@ -329,7 +329,7 @@ Public Class FrmLoadTestController
 
     End Sub
 
-    Private Sub CBClearCommandTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBClearCommandTable.Click
+    Private Sub CBClearCommandTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClearCommandTable.Click
         ' Every queued command is deleted, then both LoadTestCounter and MGRCounter are zeroed.
         ClearCommandTable()
         ResetLoadTestCounter()
@@ -385,7 +385,7 @@ Public Class FrmLoadTestController
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReplay.Click
         Dim objAL As New ArrayList
         Dim oMyDS As New DataSet
         Try
@@ -411,7 +411,7 @@ Public Class FrmLoadTestController
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClearForTestNumber.Click
 
         ' Results and completed commands are removed only when history is included. Queued
         ' commands for the test number are always removed.
@@ -487,7 +487,7 @@ Public Class FrmLoadTestController
 
     End Function
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnForceAdminUsername.Click
         Dim objAL As New ArrayList
         Dim oMyDS As New DataSet
         Try
@@ -561,7 +561,7 @@ Public Class FrmLoadTestController
             mobjSQLCommand.Parameters.AddWithValue("@TestNotes", Me.TBTEstNotes.Text)
             mobjSQLCommand.Parameters.AddWithValue("@TestNumber", Me.TBTestNumber.Text)
             ' TBTester is disabled in the designer, so this is the Windows user name set in
-            ' Form1_Load, unless that step failed.
+            ' FrmLoadTestController_Load, unless that step failed.
             mobjSQLCommand.Parameters.AddWithValue("@Tester", Me.TBTester.Text)
             mobjSQLCommand.Parameters.AddWithValue("@FileNameSuffix", Me.TBProjectProFileNameSuffix.Text)
             mobjSQLCommand.Parameters.AddWithValue("@SQLServerDescription", Me.TBSQLServerDescription.Text)

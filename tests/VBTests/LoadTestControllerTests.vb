@@ -86,7 +86,7 @@ Public Class LoadTestControllerTests
     <Test()>
     Public Sub ClearCommandTableEmptiesTheQueueAndZeroesBothCounters()
         QueueCommands()
-        Box(Of Button)("CBClearCommandTable").PerformClick()
+        Box(Of Button)("BtnClearCommandTable").PerformClick()
 
         Assert.That(Row("select count(*) from MSP_EXT_Concurrency_Commands"), Iz.EqualTo(New Object() {0}))
         Assert.That(Row("select LoadTestCounter, MGRCounter, StopLoadAt from MSP_EXT_LOADTESTCOUNTER"), Iz.EqualTo(New Object() {0, 0, 10}))
@@ -95,7 +95,7 @@ Public Class LoadTestControllerTests
     <Test()>
     Public Sub ReplaySetsEveryQueuedCommandBackToWaiting()
         QueueCommands()
-        Box(Of Button)("Button1").PerformClick()
+        Box(Of Button)("BtnReplay").PerformClick()
 
         Assert.That(Row("select count(*) from MSP_EXT_Concurrency_Commands where status = 0"), Iz.EqualTo(New Object() {2}))
     End Sub
@@ -103,7 +103,7 @@ Public Class LoadTestControllerTests
     <Test()>
     Public Sub ForceAdminUsernameRewritesEveryQueuedCommand()
         QueueCommands()
-        Box(Of Button)("Button3").PerformClick()
+        Box(Of Button)("BtnForceAdminUsername").PerformClick()
 
         Assert.That(Row("select count(*) from MSP_EXT_Concurrency_Commands where username = 'administrator'"), Iz.EqualTo(New Object() {2}))
     End Sub
@@ -125,14 +125,14 @@ Public Class LoadTestControllerTests
         Exec("insert into MSP_EXT_Concurrency_Results (CommandID, TestNumber, username) values (1, 7, 'u1')")
         Box(Of TextBox)("TBTestNumber").Text = "7"
 
-        Box(Of Button)("Button2").PerformClick()
+        Box(Of Button)("BtnClearForTestNumber").PerformClick()
         Assert.That(Row("select count(*) from MSP_EXT_Concurrency_Commands where TestNumber = 7"), Iz.EqualTo(New Object() {0}))
         Assert.That(Row("select count(*) from MSP_EXT_Concurrency_Commands where TestNumber = 8"), Iz.EqualTo(New Object() {1}))
         Assert.That(Row("select count(*) from MSP_EXT_Concurrency_Commands_completed where TestNumber = 7"), Iz.EqualTo(New Object() {1}))
         Assert.That(Row("select count(*) from MSP_EXT_Concurrency_Results where TestNumber = 7"), Iz.EqualTo(New Object() {1}))
 
         Box(Of CheckBox)("CBIncludeHistory").Checked = True
-        Box(Of Button)("Button2").PerformClick()
+        Box(Of Button)("BtnClearForTestNumber").PerformClick()
         Assert.That(Row("select count(*) from MSP_EXT_Concurrency_Commands_completed where TestNumber = 7"), Iz.EqualTo(New Object() {0}))
         Assert.That(Row("select count(*) from MSP_EXT_Concurrency_Results where TestNumber = 7"), Iz.EqualTo(New Object() {0}))
         Assert.That(Row("select count(*) from MSP_EXT_Concurrency_Commands_completed where TestNumber = 8"), Iz.EqualTo(New Object() {1}))
