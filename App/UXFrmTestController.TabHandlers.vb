@@ -138,13 +138,21 @@ Partial Public Class UXFrmTestController
                 Return
             End If
 
+            ' The commands of a workflow whose assembly or class is not in the tree have none to
+            ' store.
+            If CurrentAssemblyNode Is Nothing OrElse CurrentClassNode Is Nothing Then
+                MessageBox.Show("The assembly or class of the " & Me.txtWorkflowName.Text & " workflow is not in the available commands.", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End If
+
             'Workflow name is OK, it has commands so add to list of workflows
             Me.lbWorkflows.Items.Add(Me.txtWorkflowName.Text)
             'Create the workflow in the dataset
             Dim workflowRow As DataRow = Me.ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_WORKFLOW.Rows.Add()
             workflowRow("Name") = Me.txtWorkflowName.Text
-            ' These rely on the nodes recorded when the first command was picked; the tree stays
-            ' frozen while commands are listed, so they match every command saved below.
+            ' These rely on the nodes recorded when the first command was picked or the workflow
+            ' was selected; the tree stays frozen while commands are listed, so they match every
+            ' command saved below.
             workflowRow("AssemblyName") = CurrentAssemblyNode.Text
             workflowRow("ClassName") = CurrentClassNode.Text
             workflowRow("FullAssemblyName") = CurrentAssemblyNode.Tag
@@ -292,6 +300,22 @@ Partial Public Class UXFrmTestController
                 If row("Name").ToString = Me.lbWorkflows.SelectedItem.ToString Then
                     Me.lbWorkflowCommands.Items.Add(row("CommandName").ToString)
                 End If
+            End If
+        Next
+        ' The listed commands belong to the selected workflow's assembly and class, not to the
+        ' nodes of an earlier pick; both stay unset when the tree does not hold them.
+        CurrentAssemblyNode = Nothing
+        CurrentClassNode = Nothing
+        For Each row As DataRow In Me.ALTATO_Test_FrameworkDataSet.MSP_EXT_NEW_WORKFLOW.Rows
+            If row.RowState <> DataRowState.Deleted AndAlso row("Name").ToString = Me.lbWorkflows.SelectedItem.ToString Then
+                For Each tn As TreeNode In Me.tvAvailableCommands.Nodes
+                    For Each tnClass As TreeNode In tn.Nodes
+                        If tn.Text = row("AssemblyName").ToString And tnClass.Text = row("ClassName").ToString Then
+                            CurrentAssemblyNode = tn
+                            CurrentClassNode = tnClass
+                        End If
+                    Next
+                Next
             End If
         Next
         ' With the selected name in the box, pressing Add again reports it as already used.

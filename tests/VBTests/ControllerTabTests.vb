@@ -133,8 +133,11 @@ Public Class ControllerTabTests
     End Sub
 
     <Test()>
-    Public Sub AWorkflowNeedsANewNameAndCommands()
+    Public Sub AWorkflowNeedsANewNameCommandsAndItsAssembly()
         Exec("insert into MSP_EXT_NEW_ASSEMBLY (Name, FullName) values ('ProjectServerTests.dll', 'ProjectServerTests.dll')")
+        OrdersWorkflow()
+        Exec("insert into MSP_EXT_NEW_WORKFLOW (Name, AssemblyName, ClassName) values ('Old', 'Gone.dll', 'Gone.Tests')")
+        Exec("insert into MSP_EXT_NEW_WORKFLOWCOMMAND (Name, CommandName) values ('Old', 'Run')")
         Open("TPWorkflow")
         PickCommand(Ctl(Of TreeView)("tvAvailableCommands").Nodes(0).Nodes(0).Nodes(0))
         AddWorkflow("Smoke")
@@ -142,9 +145,18 @@ Public Class ControllerTabTests
         AddWorkflow("Smoke")
         Ctl(Of ListBox)("lbWorkflowCommands").Items.Clear()
         AddWorkflow("Empty")
+        ' A saved workflow added under a new name keeps its own assembly and class.
+        Ctl(Of ListBox)("lbWorkflows").SelectedItem = "Orders"
+        AddWorkflow("Orders copy")
+        Ctl(Of ListBox)("lbWorkflows").SelectedItem = "Old"
+        AddWorkflow("Old copy")
         Assert.That(messages, Iz.EqualTo(New String() {"Smoke is already used as a workflow name.  Select another one.",
-                                                       "The Empty workflow does not contain any commands."}))
-        Assert.That(Texts(Ctl(Of ListBox)("lbWorkflows").Items), Iz.EqualTo(New String() {"Smoke"}))
+                                                       "The Empty workflow does not contain any commands.",
+                                                       "The assembly or class of the Old copy workflow is not in the available commands."}))
+        Assert.That(Texts(Ctl(Of ListBox)("lbWorkflows").Items), Iz.EqualTo(New String() {"Orders", "Old", "Smoke", "Orders copy"}))
+        Click(frm, "menuSaveChanges")
+        Assert.That(Row("select AssemblyName, ClassName from MSP_EXT_NEW_WORKFLOW where Name = 'Orders copy'"),
+                    Iz.EqualTo(New Object() {"BriraRaExample.dll", "BriraRaExample.OrderTests"}))
     End Sub
 
     <Test()>
