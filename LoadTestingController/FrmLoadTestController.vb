@@ -296,16 +296,16 @@ Public Class FrmLoadTestController
     End Sub
 
     ''' <summary>
-    ''' Builds a SQL-authentication connection string for the results database and returns the
-    ''' connection unopened. It also stores the server, user and database names in the form's
-    ''' fields.
+    ''' Builds a SQL-authentication connection string for the results database, with the login
+    ''' from the config file, and returns the connection unopened. It also stores the server, user
+    ''' and database names in the form's fields.
     ''' </summary>
     Private Function GetConnObjForService() As System.Data.SqlClient.SqlConnection
         Dim objsqlConnection As New SqlClient.SqlConnection
 
         sSQLServerName = "dbhost.example"
-        sPassword = "<password>"
-        SUserName = "sa"
+        sPassword = System.Configuration.ConfigurationManager.AppSettings("Password")
+        SUserName = System.Configuration.ConfigurationManager.AppSettings("UserName")
         sProjectServerDBname = "EPM Test Framework Results"
 
         objsqlConnection.ConnectionString = "data source=" & sSQLServerName & _
